@@ -1,0 +1,67 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents helpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents FfmpegToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents convertfolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents cmbBitrate As System.Windows.Forms.ComboBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lsbVdoType As System.Windows.Forms.ComboBox
+    Friend WithEvents lsbVdoCodex As System.Windows.Forms.ComboBox
+    Friend WithEvents lsbVdoSize As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSound As System.Windows.Forms.ComboBox
+    Friend WithEvents ckbSndonly As System.Windows.Forms.CheckBox
+    Friend WithEvents วธใชงานToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ผพฒนาโปรแกรมToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents labbitrate As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmbvdobitrate As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbframterate As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmbAspectVdo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Bgw1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents Labelprog1 As System.Windows.Forms.Label
+    Friend WithEvents ckbSavesame As System.Windows.Forms.CheckBox
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents txtbxFoldersave As System.Windows.Forms.Label
+    Friend WithEvents lablistsubtitle As System.Windows.Forms.Label
+    Friend WithEvents lablistsndtrck As System.Windows.Forms.Label
+    Friend WithEvents cmblistsndtrck As System.Windows.Forms.CheckedListBox
+    Friend WithEvents cmblistsubtitle As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Labelthai25 As System.Windows.Forms.Label
+    Friend WithEvents ดงซบออกToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents เปนไฟลSrtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents เปนไฟลSrtToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents เปนไฟลAssToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents labPlaytrack As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents btnpview As System.Windows.Forms.Button
+    Friend WithEvents labdatqua As System.Windows.Forms.Label
+    Friend WithEvents หมนวดโอToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents กลบหวแนวนอนToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents กลบหวแนวตงToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน90องศากลบดานToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน90องศากลบดานToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน45องศาToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน180องศาToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน45องศาทวนเขมToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมนวดโอแบบเรวToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน90องศาToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน90องศาทวนเขมToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents หมน180องศาToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents อาจไมมผลกบบางอปกรณToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
