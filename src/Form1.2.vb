@@ -10,7 +10,9 @@ Partial Public Class Form1
 
         ' The check below runs after readcon(), so it sees whatever output type is selected at
         ' that point. Types 6 to 12 pick sound entries 1 to 7, and type 16 picks entry 9; all of
-        ' these also turn on sound-only.
+        ' these also turn on sound-only. Index 0 ("mp4") is selected first, so a format in
+        ' config.ini still wins.
+        lsbVdoType.SelectedIndex = 0
         readcon()
         If lsbVdoType.SelectedIndex = (6) Then
             lstSound.SelectedIndex = 1
@@ -141,6 +143,66 @@ Partial Public Class Form1
 
 
     End Sub
+    ''' <summary>
+    ''' Runs what Button1_Click prepared: ffmpeg with TextBox1's arguments, or temp.bat through the
+    ''' command interpreter for a folder and the fine GIF. Each "time=" ffmpeg prints is reported
+    ''' as a share of totoalsec; the exit code is the result.
+    ''' </summary>
+    Private Sub Bgw1_DoWork(sender As Object, e As DoWorkEventArgs) Handles Bgw1.DoWork
+        Dim progline As String
+        If workmode = "foldervdo" Or (vdotype = "GIF" AndAlso gifdialog_value.StartsWith("0")) Then
+            ffmpg.StartInfo.FileName = "cmd.exe"
+            ffmpg.StartInfo.Arguments = "/c temp.bat"
+        Else
+            ffmpg.StartInfo.FileName = labFmpgDir.Text
+            ffmpg.StartInfo.Arguments = TextBox1.Text
+        End If
+        ffmpg.StartInfo.UseShellExecute = False
+        ffmpg.StartInfo.CreateNoWindow = True
+        ffmpg.StartInfo.RedirectStandardError = True
+        totolseconds()
+        ffmpg.Start()
+        Bgw1.ReportProgress(0)
+        progline = ffmpg.StandardError.ReadLine()
+        Do Until progline Is Nothing
+            If progline.Contains("time=") And totoalsec > 0 Then
+                Dim hms() As String = Split(Regex.Match(progline, "time=([\d:.]+)").Groups(1).Value, ":")
+                If hms.Length = 3 Then Bgw1.ReportProgress(Math.Min(100, Int((Val(hms(0)) * 3600 + Val(hms(1)) * 60 + Val(hms(2))) * 100 / totoalsec)))
+            End If
+            progline = ffmpg.StandardError.ReadLine()
+        Loop
+        ffmpg.WaitForExit()
+        e.Cancel = Bgw1.CancellationPending
+        e.Result = ffmpg.ExitCode
+    End Sub
+
+    Private Sub Bgw1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles Bgw1.ProgressChanged
+        Labelprog1.Text = "ผลการทำงาน " & e.ProgressPercentage & "%"
+        Labelprog1.Visible = True
+        btnCancel.Visible = True
+        Button1.Enabled = False
+    End Sub
+
+    Private Sub Bgw1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Bgw1.RunWorkerCompleted
+        Button1.Enabled = True
+        btnCancel.Visible = False
+        If e.Error IsNot Nothing Then
+            Labelprog1.Text = "ทำงานไม่สำเร็จ: " & e.Error.Message
+        ElseIf e.Cancelled Then
+            Labelprog1.Text = "ยกเลิกการทำงานแล้ว"
+        ElseIf e.Result <> 0 Then
+            Labelprog1.Text = "ทำงานไม่สำเร็จ (ffmpeg: " & e.Result & ")"
+        Else
+            Labelprog1.Text = "ทำงานเสร็จแล้ว 100%"
+            LinkLabel2.Visible = True
+        End If
+    End Sub
+
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        Bgw1.CancelAsync()
+        progkill()
+    End Sub
+
     Public Function Checkvdofile(filevdo As String) As String
         ' These are reset on each call so split, cut and rotate settings from the last file don't
         ' carry over.

@@ -734,4 +734,59 @@ Partial Public Class Form1
         If lsbVdoSize.SelectedIndex > 0 And lsbVdoCodex.SelectedIndex = 0 Then lsbVdoCodex.SelectedIndex = 1
     End Sub
 
+    Private Sub Buttonopenvdo_Click(sender As Object, e As EventArgs) Handles Buttonopenvdo.Click
+        ' txtbxFilename_TextChanged loads the chosen file.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then txtbxFilename.Text = OpenFileDialog1.FileName
+    End Sub
+
+    Private Sub btnLoadlogo_Click(sender As Object, e As EventArgs) Handles btnLoadlogo.Click
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Filter = "ไฟล์ภาพ(*.png;*.jpg;*.bmp;*.gif)|*.png;*.jpg;*.bmp;*.gif|All files (*.*)|*.*"
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtboxFileLogo.Text = openFileDialog1.FileName
+            labrmlogo.Visible = True
+        End If
+    End Sub
+
+    Private Sub btnpview_Click(sender As Object, e As EventArgs) Handles btnpview.Click
+        If ffmplayexis = "none" Then
+            MsgBox("ไม่พบไฟล์ ffplay.exe กรุณาตั้งค่าก่อน หรือ download มาใส่ที่เดียวกันกับโปรแกรม")
+        Else
+            ' Checkpara fills TextBox2 with the preview's arguments.
+            Checkpara(txtbxFilename.Text, lsbVdoCodex.SelectedItem.ToString(), lsbVdoSize.SelectedItem.ToString(), lstSound.SelectedItem.ToString(), CheckBox1.Checked)
+            If labPlaytrack.Visible Then labPlaytrack_Click(labPlaytrack, Nothing)
+            ffplay.StartInfo.FileName = labFFplayLoc.Text
+            ffplay.StartInfo.Arguments = TextBox2.Text
+            ffplay.StartInfo.UseShellExecute = False
+            ffplay.Start()
+            labPlaytrack.Visible = True
+            Timer1.Start()
+        End If
+    End Sub
+
+    Private Sub cmblistsndtrck_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmblistsndtrck.SelectedIndexChanged
+        ' Plays only the selected audio track, without picture, so the user hears which one it is.
+        If ffmplayexis = "none" Or cmblistsndtrck.SelectedIndex < 0 Then Exit Sub
+        If labPlaytrack.Visible Then labPlaytrack_Click(labPlaytrack, Nothing)
+        ffplay.StartInfo.FileName = labFFplayLoc.Text
+        ffplay.StartInfo.Arguments = "-nodisp -autoexit -ast a:" & cmblistsndtrck.SelectedIndex & " -i " & Chr(34) & txtbxFilename.Text & Chr(34)
+        ffplay.StartInfo.UseShellExecute = False
+        ffplay.Start()
+        labPlaytrack.Visible = True
+        Timer1.Start()
+    End Sub
+
+    Private Sub labPlaytrack_Click(sender As Object, e As EventArgs) Handles labPlaytrack.Click
+        ' Shown only after ffplay has started.
+        If Not ffplay.HasExited Then ffplay.Kill()
+        labPlaytrack.Visible = False
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If ffplay.HasExited Then
+            labPlaytrack.Visible = False
+            Timer1.Stop()
+        End If
+    End Sub
+
 End Class

@@ -92,6 +92,99 @@ Partial Public Class Form1
         End If
     End Function
 
+    ''' <summary>
+    ''' Runs ffmpeg on the loaded file and fills the input labels and track lists from what it
+    ''' prints on stderr.
+    ''' </summary>
+    Public Sub inputinfo()
+        Dim ffinfo As New Process
+        Dim infotext, ipstream As String
+
+        ipduration = Nothing
+        ipaudiocnt = 0
+        ipsubtitlecnt = 0
+        If ffmpegexis = "none" Then Exit Sub
+        labInputcodec.Text = ""
+        ffinfo.StartInfo.FileName = labFmpgDir.Text
+        ffinfo.StartInfo.Arguments = "-hide_banner -i " & Chr(34) & txtbxFilename.Text & Chr(34)
+        ffinfo.StartInfo.UseShellExecute = False
+        ffinfo.StartInfo.CreateNoWindow = True
+        ffinfo.StartInfo.RedirectStandardError = True
+        ffinfo.StartInfo.StandardErrorEncoding = Encoding.UTF8
+        ffinfo.Start()
+        infotext = ffinfo.StandardError.ReadToEnd()
+        ffinfo.WaitForExit()
+
+        For Each ipline As String In Split(infotext, vbLf)
+            ipline = Trim(ipline.Replace(vbCr, ""))
+            If ipline.StartsWith("Duration:") Then
+                ' "Duration: 00:01:30.50, start: 0.000000, bitrate: 224 kb/s"
+                ipduration = Regex.Match(ipline, "Duration: (\d+:\d+:[\d.]+)").Groups(1).Value
+                labInputlengh.Text = "ความยาว: " & ipduration
+                labvodbtrate.Text = Regex.Match(ipline, "bitrate: .*").Value
+            ElseIf ipline.StartsWith("Stream #") Then
+                ' "Stream #0:1(tha): Audio: aac, 44100 Hz, ..." is kept from the stream's kind on.
+                ipstream = Regex.Match(ipline, "(Video|Audio|Subtitle): .*").Value
+                If labInputcodec.Text = "" Then labInputcodec.Text = ipstream
+                If ipstream.StartsWith("Video:") Then
+                    labvdowh.Text = Regex.Match(ipstream, "\d{2,}x\d{2,}").Value
+                    labipfps.Text = Regex.Match(ipstream, "([\d.]+) fps").Groups(1).Value
+                ElseIf ipstream.StartsWith("Audio:") Then
+                    ipaudiocnt = ipaudiocnt + 1
+                    cmblistsndtrck.Items.Add(ipstream, True)
+                ElseIf ipstream.StartsWith("Subtitle:") Then
+                    ipsubtitlecnt = ipsubtitlecnt + 1
+                    cmblistsubtitle.Items.Add(ipstream, False)
+                End If
+            End If
+        Next
+
+        labInputsndtrck.Text = "แทร็คเสียง: " & ipaudiocnt
+        labInputsubtitle.Text = "ซับไตเติ้ล: " & ipsubtitlecnt
+        If File.Exists(txtbxFilename.Text) Then labipfilesize.Text = "ขนาดไฟล์: " & Format(FileLen(txtbxFilename.Text) / 1048576, "0.00") & " MB"
+        lablistsndtrck.Visible = ipaudiocnt > 0
+        cmblistsndtrck.Visible = ipaudiocnt > 0
+        lablistsubtitle.Visible = ipsubtitlecnt > 0
+        cmblistsubtitle.Visible = ipsubtitlecnt > 0
+        RichTextBox1.Text = labInputlengh.Text & "  " & labInputsndtrck.Text & "  " & labInputsubtitle.Text & "  " & labipfilesize.Text
+        RichTextBox1.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Sets totoalsec to the whole seconds of ipduration and returns it: "00:01:30.50" gives 90,
+    ''' and no loaded file gives 0.
+    ''' </summary>
+    Public Function totolseconds() As Integer
+        Dim hms() As String = Split(ipduration & "", ":")
+        totoalsec = 0
+        If hms.Length = 3 Then totoalsec = Int(Val(hms(0)) * 3600 + Val(hms(1)) * 60 + Val(hms(2)))
+        Return totoalsec
+    End Function
+
+    ''' <summary>
+    ''' Ends the conversion and the player where they run, so none outlives the window.
+    ''' </summary>
+    Private Sub OnApplicationExit(sender As Object, e As EventArgs)
+        For Each prog As Process In {ffmpg, ffplay}
+            Try
+                If Not prog.HasExited Then prog.Kill()
+            Catch ex As InvalidOperationException
+                ' Never started, so there is nothing to end.
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Stops what the program started and returns once Bgw1 is free to start again. Bgw1
+    ''' reports its end on this thread, so the message queue runs while it waits.
+    ''' </summary>
+    Private Sub progkill()
+        OnApplicationExit(Me, EventArgs.Empty)
+        Do While Bgw1.IsBusy
+            Application.DoEvents()
+        Loop
+    End Sub
+
 
     Private Function togif() As String
         Dim togifstr As String = ""

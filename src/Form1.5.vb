@@ -442,4 +442,68 @@ Partial Public Class Form1
         gif_dialog.Show()
 
     End Sub
+
+    Private Sub FfmpegToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FfmpegToolStripMenuItem.Click
+        ' Dialog1's OK writes config.ini and calls readcon and inputinfo.
+        Dialog1.ShowDialog()
+    End Sub
+
+    Private Sub วธใชงานToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles วธใชงานToolStripMenuItem.Click
+        Form3.Show()
+    End Sub
+
+    Private Sub ผพฒนาโปรแกรมToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ผพฒนาโปรแกรมToolStripMenuItem.Click
+        Process.Start("https://www.facebook.com/examplepage")
+    End Sub
+
+    Private Sub Labelthai25_Click(sender As Object, e As EventArgs) Handles Labelthai25.Click
+        Process.Start("http://www.quarilix.example")
+    End Sub
+
+    'karaoke
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        ' Karaoke works on the sound that no-sound would drop.
+        If CheckBox1.Checked Then ckbNosound.Checked = False
+    End Sub
+
+    Private Sub ckbNosound_CheckedChanged(sender As Object, e As EventArgs) Handles ckbNosound.CheckedChanged
+        If ckbNosound.Checked Then CheckBox1.Checked = False
+    End Sub
+
+    Private Sub radSubtitle2_CheckedChanged(sender As Object, e As EventArgs) Handles radSubtitle2.CheckedChanged
+        Label5.Visible = radSubtitle2.Checked
+        ' Burning in needs re-encoding, as in btnSubtitle_Click.
+        If radSubtitle2.Checked And lsbVdoCodex.SelectedIndex = 0 And My.Computer.FileSystem.FileExists(txtboxSubtitle.Text) Then lsbVdoCodex.SelectedIndex = 1
+    End Sub
+
+    'extract subtitle
+    Private Sub เปนไฟลSrtToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles เปนไฟลSrtToolStripMenuItem1.Click
+        subtitleout("srt")
+    End Sub
+
+    Private Sub เปนไฟลAssToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles เปนไฟลAssToolStripMenuItem1.Click
+        subtitleout("ass")
+    End Sub
+
+    ''' <summary>
+    ''' Writes the subtitle track checked in cmblistsubtitle, else the first, beside the loaded
+    ''' file as name.srt or name.ass, through Bgw1 like a conversion.
+    ''' </summary>
+    Private Sub subtitleout(subtype As String)
+        Dim subindex As Integer = 0
+        clstoolval()
+        If String.IsNullOrEmpty(txtbxFilename.Text) Or workmode <> "singlevdo" Then
+            MsgBox("ไฟล์ต้นฉบับยังไม่ได้โหลด")
+        ElseIf ipsubtitlecnt = 0 Then
+            MsgBox("ไฟล์ต้นฉบับไม่มีซับไตเติ้ล")
+        Else
+            If cmblistsubtitle.CheckedIndices.Count > 0 Then subindex = cmblistsubtitle.CheckedIndices(0)
+            outputfile = Path.ChangeExtension(txtbxFilename.Text, subtype)
+            TextBox1.Text = "-i " & Chr(34) & txtbxFilename.Text & Chr(34) & " -y -hide_banner -map 0:s:" & subindex & " " & Chr(34) & outputfile & Chr(34)
+            LinkLabel2.Text = outputfile
+            laboutImgSnd.Visible = True
+            progkill()
+            Bgw1.RunWorkerAsync()
+        End If
+    End Sub
 End Class
