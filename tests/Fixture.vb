@@ -43,6 +43,11 @@ Public Module Fixture
         Return Media(name, "-f lavfi -i color=black:s=160x120:r=25:d=4 -f lavfi -i sine=d=4 -c:v libx264 -pix_fmt yuv420p -c:a aac")
     End Function
 
+    ''' <summary>Calls one of the form's private event handlers, as its control would.</summary>
+    Public Sub Raise(target As Object, handler As String)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+
     Public Function Probe(file As String, entries As String) As String
         Return Run("ffprobe", "-v error " & entries & " -of csv=p=0 """ & file & """")
     End Function
@@ -90,23 +95,25 @@ Public Module Fixture
     End Function
 
     ''' <summary>
-    ''' Answers the next modal window (MsgBox, MessageBox, InputBox) from a timer: types text into
-    ''' its box, if it has one, and closes it with result. Answered keeps its caption and message.
+    ''' Answers the next modal windows (MsgBox, MessageBox, InputBox, folder dialog) from a timer, one
+    ''' for each result in turn: types text into a window's box, if it has one, and closes it with
+    ''' its result. Answered keeps their captions and messages.
     ''' </summary>
     Public Answered As String
-    Public Sub Answer(text As String, result As DialogResult)
+    Public Sub Answer(text As String, ParamArray results() As DialogResult)
         Dim t As New Timer() With {.Interval = 100}
-        Answered = Nothing
+        Dim replies As New Queue(Of DialogResult)(results)
+        Answered = ""
         AddHandler t.Tick, Sub()
                                For Each fm As Form In Application.OpenForms
-                                   If fm.Modal Then
-                                       t.Stop()
+                                   If fm.Modal And fm.DialogResult = DialogResult.None Then
                                        Dim message = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       Answered = fm.Text & " " & If(message Is Nothing, "", message.GetValue(fm))
+                                       Answered &= fm.Text & " " & If(message Is Nothing, "", message.GetValue(fm)) & vbLf
                                        For Each c As Control In fm.Controls
                                            If TypeOf c Is TextBox Then c.Text = text
                                        Next
-                                       fm.DialogResult = result
+                                       fm.DialogResult = replies.Dequeue()
+                                       If replies.Count = 0 Then t.Stop()
                                        Exit For
                                    End If
                                Next

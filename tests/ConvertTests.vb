@@ -1,0 +1,113 @@
+Public Class ConvertTests
+    Private Function Streams(file As String) As String
+        Return Probe(file, "-show_entries stream=codec_type").Replace(vbLf, ",")
+    End Function
+
+    Private Function Brightest(file As String) As Integer
+        Return Frame(file).Max()
+    End Function
+
+    <Fact>
+    Public Sub ConvertsOneFileBesideItsSource()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("one.mp4")
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.Button1.PerformClick()
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal(Path.ChangeExtension(f.txtbxFilename.Text, "mkv"), f.LinkLabel2.Text)
+        Assert.True(f.LinkLabel2.Visible And f.Button1.Enabled And Not f.btnCancel.Visible)
+        Assert.Equal("video,audio", Streams(f.LinkLabel2.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ConvertsSoundOnlyToMp3()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("one.mp4")
+        f.lsbVdoType.SelectedItem = "mp3"
+        Assert.True(f.ckbSndonly.Checked)
+        f.Button1.PerformClick()
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("audio", Streams(Path.ChangeExtension(f.txtbxFilename.Text, "mp3")))
+    End Sub
+
+    <Fact>
+    Public Sub AnAddedSoundFileBecomesANewTrack()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("dub.mp4")
+        f.txtboxfileSound1.Text = Media("tone.mp3", "-f lavfi -i sine=d=3")
+        f.ckbAddaudiotck.Checked = True
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.Button1.PerformClick()
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("video,audio,audio", Streams(f.LinkLabel2.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ASubtitleFileBecomesATrack()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("subtrack.mp4")
+        f.txtboxSubtitle.Text = Srt()
+        f.radSubtitle1.Checked = True
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.Button1.PerformClick()
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("video,audio,subtitle", Streams(f.LinkLabel2.Text))
+    End Sub
+
+    <Fact>
+    Public Sub BurningInASubtitleShowsItsNoteAndDrawsItsText()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("burn.mp4")
+        f.txtboxSubtitle.Text = Srt()
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.radSubtitle1.Checked = True
+        Assert.False(f.Label5.Visible)
+        f.radSubtitle2.Checked = True
+        Assert.True(f.Label5.Visible)
+        Assert.Equal(1, f.lsbVdoCodex.SelectedIndex)
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.lsbVdoCodex.SelectedIndex = 1
+        f.Button1.PerformClick()
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("video,audio", Streams(f.LinkLabel2.Text))
+        Assert.True(Brightest(f.LinkLabel2.Text) > 150)
+    End Sub
+
+    <Fact>
+    Public Sub ALogoIsOverlaidInItsCorner()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("logo.mp4")
+        f.txtboxFileLogo.Text = Media("white.png", "-f lavfi -i color=white:s=20x20 -frames:v 1")
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.lsbVdoCodex.SelectedIndex = 1
+        f.Button1.PerformClick()
+        Assert.Contains("-filter_complex overlay=""main_w-overlay_w-20:20", f.TextBox1.Text)
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Dim pixels As Byte() = Frame(f.LinkLabel2.Text)
+        Assert.True(pixels(30 * 160 + 130) > 200)
+        Assert.True(pixels(100 * 160 + 20) < 50)
+    End Sub
+
+    <Fact>
+    Public Sub AFilterFromTheListChangesTheFrames()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("negative.mp4")
+        f.ListBox1.SelectedIndex = 3
+        Raise(f, "ListBox1_DoubleClick")
+        Forms.filtercolor.cmbcolor.SelectedItem = "สี: negative"
+        Forms.filtercolor.OK_Button.PerformClick()
+        Assert.Equal("สี: negative", f.Listselfilter.Items(0))
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.lsbVdoCodex.SelectedIndex = 1
+        f.Button1.PerformClick()
+        Assert.Contains("curves=negative", f.TextBox1.Text)
+        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.True(Frame(f.LinkLabel2.Text).Min() > 200)
+    End Sub
+
+    Friend Shared Function Srt() As String
+        Dim file As String = Path.Combine(Work, "hello.srt")
+        IO.File.WriteAllText(file, "1" & vbLf & "00:00:00,000 --> 00:00:04,000" & vbLf & "HELLO THERE" & vbLf)
+        Return file
+    End Function
+End Class
