@@ -24,7 +24,7 @@ Public Class Dialog1
 
         End If
         If My.Computer.FileSystem.FileExists(Label2.Text) Then
-            Form1.labFmpgDir.Text = Label2.Text
+            Form1.labFFplayLoc.Text = Label2.Text
             Form1.ffmplayexis = "exist"
             Form1.labFfmLocat.Visible = False
         Else
@@ -87,7 +87,7 @@ Public Class Dialog1
 
         End If
         If My.Computer.FileSystem.FileExists("ffplay.exe") Then
-            Form1.labFmpgDir.Text = My.Computer.FileSystem.CurrentDirectory + "\ffplay.exe"
+            Form1.labFFplayLoc.Text = My.Computer.FileSystem.CurrentDirectory + "\ffplay.exe"
             Label2.Text = My.Computer.FileSystem.CurrentDirectory + "\ffplay.exe"
             Form1.ffmplayexis = "exist"
         End If

@@ -94,30 +94,40 @@ Public Module Fixture
         Return f.Labelprog1.Text
     End Function
 
-    ''' <summary>
-    ''' Answers the next modal windows (MsgBox, MessageBox, InputBox, folder dialog) from a timer, one
-    ''' for each result in turn: types text into a window's box, if it has one, and closes it with
-    ''' its result. Answered keeps their captions and messages.
-    ''' </summary>
-    Public Answered As String
-    Public Sub Answer(text As String, ParamArray results() As DialogResult)
+    ''' <summary>Runs each act in turn on the next modal window that opens, from a timer.</summary>
+    Public Sub OnModal(ParamArray acts() As Action(Of Form))
         Dim t As New Timer() With {.Interval = 100}
-        Dim replies As New Queue(Of DialogResult)(results)
-        Answered = ""
+        Dim queue As New Queue(Of Action(Of Form))(acts)
+        Dim done As New List(Of Form)
         AddHandler t.Tick, Sub()
                                For Each fm As Form In Application.OpenForms
-                                   If fm.Modal And fm.DialogResult = DialogResult.None Then
-                                       Dim message = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                       Answered &= fm.Text & " " & If(message Is Nothing, "", message.GetValue(fm)) & vbLf
-                                       For Each c As Control In fm.Controls
-                                           If TypeOf c Is TextBox Then c.Text = text
-                                       Next
-                                       fm.DialogResult = replies.Dequeue()
-                                       If replies.Count = 0 Then t.Stop()
+                                   If fm.Modal And Not done.Contains(fm) Then
+                                       If queue.Count = 1 Then t.Stop()
+                                       done.Add(fm)
+                                       queue.Dequeue()(fm)
                                        Exit For
                                    End If
                                Next
                            End Sub
         t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next modal windows (MsgBox, MessageBox, InputBox, folder dialog), one for each
+    ''' result in turn: types text into a window's box, if it has one, and closes it with its result.
+    ''' Answered keeps their captions and messages.
+    ''' </summary>
+    Public Answered As String
+    Public Sub Answer(text As String, ParamArray results() As DialogResult)
+        Answered = ""
+        OnModal(Array.ConvertAll(results, Function(result) New Action(Of Form)(
+            Sub(fm)
+                Dim message = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Answered &= fm.Text & " " & If(message Is Nothing, "", message.GetValue(fm)) & vbLf
+                For Each c As Control In fm.Controls
+                    If TypeOf c Is TextBox Then c.Text = text
+                Next
+                fm.DialogResult = result
+            End Sub)))
     End Sub
 End Module
