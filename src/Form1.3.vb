@@ -754,22 +754,24 @@ Partial Public Class Form1
         Else
             ' Checkpara fills TextBox2 with the preview's arguments.
             Checkpara(txtbxFilename.Text, lsbVdoCodex.SelectedItem.ToString(), lsbVdoSize.SelectedItem.ToString(), lstSound.SelectedItem.ToString(), CheckBox1.Checked)
-            If labPlaytrack.Visible Then labPlaytrack_Click(labPlaytrack, Nothing)
-            ffplay.StartInfo.FileName = labFFplayLoc.Text
-            ffplay.StartInfo.Arguments = TextBox2.Text
-            ffplay.StartInfo.UseShellExecute = False
-            ffplay.Start()
-            labPlaytrack.Visible = True
-            Timer1.Start()
+            playffplay(TextBox2.Text)
         End If
     End Sub
 
     Private Sub cmblistsndtrck_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmblistsndtrck.SelectedIndexChanged
         ' Plays only the selected audio track, without picture, so the user hears which one it is.
         If ffmplayexis = "none" Or cmblistsndtrck.SelectedIndex < 0 Then Exit Sub
+        playffplay("-nodisp -autoexit -ast a:" & cmblistsndtrck.SelectedIndex & " -i " & Chr(34) & txtbxFilename.Text & Chr(34))
+    End Sub
+
+    ''' <summary>
+    ''' Starts ffplay with these arguments in place of anything it still plays, and shows หยุดเล่น
+    ''' until it ends.
+    ''' </summary>
+    Private Sub playffplay(playpara As String)
         If labPlaytrack.Visible Then labPlaytrack_Click(labPlaytrack, Nothing)
         ffplay.StartInfo.FileName = labFFplayLoc.Text
-        ffplay.StartInfo.Arguments = "-nodisp -autoexit -ast a:" & cmblistsndtrck.SelectedIndex & " -i " & Chr(34) & txtbxFilename.Text & Chr(34)
+        ffplay.StartInfo.Arguments = playpara
         ffplay.StartInfo.UseShellExecute = False
         ffplay.Start()
         labPlaytrack.Visible = True
