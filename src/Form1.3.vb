@@ -533,6 +533,8 @@ Partial Public Class Form1
 
             Checkvdofile(workmode)
 
+            ' No file's tracks are chosen, so Checkpara maps the first audio stream of each file.
+            ipaudiocnt = 0
             cmblistsndtrck.Items.Clear()
             cmblistsubtitle.Items.Clear()
             LinkLabel2.Visible = False

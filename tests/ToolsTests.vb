@@ -68,6 +68,7 @@ Public Class ToolsTests
     <Fact>
     Public Sub AWholeFolderIsConvertedIntoItsNewfileFolder()
         Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("a.mp4")
         Dim folder As String = Path.GetDirectoryName(BlackClip("a.mp4")).Replace("/a", "/batch")
         Directory.CreateDirectory(folder)
         IO.File.Copy(BlackClip("a.mp4"), Path.Combine(folder, "a.mp4"), True)
