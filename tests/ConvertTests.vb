@@ -1,12 +1,4 @@
 Public Class ConvertTests
-    Private Function Streams(file As String) As String
-        Return Probe(file, "-show_entries stream=codec_type").Replace(vbLf, ",")
-    End Function
-
-    Private Function Brightest(file As String) As Integer
-        Return Frame(file).Max()
-    End Function
-
     <Fact>
     Public Sub ConvertsOneFileBesideItsSource()
         Dim f As Form1 = NewForm1()
@@ -70,7 +62,7 @@ Public Class ConvertTests
         f.Button1.PerformClick()
         Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
         Assert.Equal("video,audio", Streams(f.LinkLabel2.Text))
-        Assert.True(Brightest(f.LinkLabel2.Text) > 150)
+        Assert.True(Frame(f.LinkLabel2.Text).Max() > 150)
     End Sub
 
     <Fact>

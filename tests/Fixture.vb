@@ -52,6 +52,11 @@ Public Module Fixture
         Return Run("ffprobe", "-v error " & entries & " -of csv=p=0 """ & file & """")
     End Function
 
+    ''' <summary>The kinds of a file's streams in order, such as "video,audio".</summary>
+    Public Function Streams(file As String) As String
+        Return Probe(file, "-show_entries stream=codec_type").Replace(vbLf, ",")
+    End Function
+
     ''' <summary>The grey levels of the frame at 1 s of a video.</summary>
     Public Function Frame(file As String) As Byte()
         Dim p As New Process()

@@ -15,7 +15,7 @@ Public Class ToolsTests
         f.txtbxFilename.Text = BlackClip("mute.mp4")
         f.removesoundToolStripMenuItem.PerformClick()
         Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
-        Assert.Equal("video", Probe(f.LinkLabel2.Text, "-show_entries stream=codec_type"))
+        Assert.Equal("video", Streams(f.LinkLabel2.Text))
     End Sub
 
     <Fact>
@@ -83,7 +83,7 @@ Public Class ToolsTests
         Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
         Assert.Equal(folder & "\_newfile", f.LinkLabel2.Text)
         For Each name As String In {"a", "b"}
-            Assert.Equal("video,audio", Probe(Path.Combine(folder, "_newfile", name & ".mkv"), "-show_entries stream=codec_type").Replace(vbLf, ","))
+            Assert.Equal("video,audio", Streams(Path.Combine(folder, "_newfile", name & ".mkv")))
         Next
     End Sub
 
