@@ -186,14 +186,16 @@ Partial Public Class Form1
     Private Sub Bgw1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Bgw1.RunWorkerCompleted
         Button1.Enabled = True
         btnCancel.Visible = False
+        ' Labelprog1 lies over Button1, so it is hidden; a GIF's type is set back to the chosen one.
+        Labelprog1.Visible = False
+        vdotype = lsbVdoType.SelectedItem.ToString
         If e.Error IsNot Nothing Then
-            Labelprog1.Text = "ทำงานไม่สำเร็จ: " & e.Error.Message
+            MsgBox("ทำงานไม่สำเร็จ: " & e.Error.Message)
         ElseIf e.Cancelled Then
-            Labelprog1.Text = "ยกเลิกการทำงานแล้ว"
+            ' Nothing more to tell.
         ElseIf e.Result <> 0 Then
-            Labelprog1.Text = "ทำงานไม่สำเร็จ (ffmpeg: " & e.Result & ")"
+            MsgBox("ทำงานไม่สำเร็จ (ffmpeg: " & e.Result & ")")
         Else
-            Labelprog1.Text = "ทำงานเสร็จแล้ว 100%"
             LinkLabel2.Visible = True
         End If
     End Sub

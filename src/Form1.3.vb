@@ -747,6 +747,8 @@ Partial Public Class Form1
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
             txtboxFileLogo.Text = openFileDialog1.FileName
             labrmlogo.Visible = True
+            ' The logo overlay needs re-encoding, so codec index 0 is moved to 1.
+            If lsbVdoCodex.SelectedIndex = 0 Then lsbVdoCodex.SelectedIndex = 1
         End If
     End Sub
 

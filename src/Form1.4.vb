@@ -138,6 +138,7 @@ Partial Public Class Form1
                 End If
             End If
         Next
+        totolseconds()
 
         labInputsndtrck.Text = "แทร็คเสียง: " & ipaudiocnt
         labInputsubtitle.Text = "ซับไตเติ้ล: " & ipsubtitlecnt
@@ -349,17 +350,16 @@ Partial Public Class Form1
             ' returns "", and then nothing runs.
             cutsec = InputBox("เวลาวินาทีที่จะตัดช่วงแรกออก?" & vbCrLf & "เช่นใส่ 70 หมายถึงตัดออก ตั้งแต่วินาทีแรกจนถึง 1 นาที 10 วินาที" & vbCrLf & "ถ้าต้องการใส่เป็นนาที : พิมพ์ตัวเลขใส่ m เช่น 30m", "ตัดช่วงแรกออก ตามจำนวนวินาที", 30)
             If Not String.IsNullOrEmpty(cutsec) Then
+                If cutsec.Contains("m") Then
+                    cutsec = cutsec.Replace("m", "")
+                    xcutsec = Val(cutsec) * 60
+                    cutsec = xcutsec.ToString
+                End If
                 If Val(cutsec) > totoalsec Then
                     MsgBox("วินาทีที่ใส่ มากกว่าความยาวของไฟล์ที่โหลด")
                     Return
                 Else
-                    If cutsec.Contains("m") Then
-                        cutsec = cutsec.Replace("m", "")
-                        xcutsec = Val(cutsec) * 60
-                        seccut = " -ss " & xcutsec.ToString & " "
-                    Else
-                        seccut = " -ss " & cutsec.ToString & " "
-                    End If
+                    seccut = " -ss " & cutsec.ToString & " "
                 End If
                 Call Button1_Click(Button1, Nothing)
             End If

@@ -5,10 +5,20 @@ Public Class ConvertTests
         f.txtbxFilename.Text = BlackClip("one.mp4")
         f.lsbVdoType.SelectedItem = "mkv"
         f.Button1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal(Path.ChangeExtension(f.txtbxFilename.Text, "mkv"), f.LinkLabel2.Text)
-        Assert.True(f.LinkLabel2.Visible And f.Button1.Enabled And Not f.btnCancel.Visible)
+        Assert.True(f.LinkLabel2.Visible And f.Button1.Enabled And Not f.btnCancel.Visible And Not f.Labelprog1.Visible)
         Assert.Equal("video,audio", Streams(f.LinkLabel2.Text))
+    End Sub
+
+    <Fact>
+    Public Sub AFailureIsToldWithFfmpegsExitCode()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = Media("gone.mp4", "-f lavfi -i sine=d=1")
+        IO.File.Delete(f.txtbxFilename.Text)
+        f.Button1.PerformClick()
+        Assert.Contains("ทำงานไม่สำเร็จ (ffmpeg: ", Finish(f))
+        Assert.False(f.LinkLabel2.Visible Or f.Labelprog1.Visible)
     End Sub
 
     <Fact>
@@ -18,7 +28,7 @@ Public Class ConvertTests
         f.lsbVdoType.SelectedItem = "mp3"
         Assert.True(f.ckbSndonly.Checked)
         f.Button1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal("audio", Streams(Path.ChangeExtension(f.txtbxFilename.Text, "mp3")))
     End Sub
 
@@ -30,7 +40,7 @@ Public Class ConvertTests
         f.ckbAddaudiotck.Checked = True
         f.lsbVdoType.SelectedItem = "mkv"
         f.Button1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal("video,audio,audio", Streams(f.LinkLabel2.Text))
     End Sub
 
@@ -42,7 +52,7 @@ Public Class ConvertTests
         f.radSubtitle1.Checked = True
         f.lsbVdoType.SelectedItem = "mkv"
         f.Button1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal("video,audio,subtitle", Streams(f.LinkLabel2.Text))
     End Sub
 
@@ -60,7 +70,7 @@ Public Class ConvertTests
         f.lsbVdoType.SelectedItem = "mkv"
         f.lsbVdoCodex.SelectedIndex = 1
         f.Button1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal("video,audio", Streams(f.LinkLabel2.Text))
         Assert.True(Frame(f.LinkLabel2.Text).Max() > 150)
     End Sub
@@ -69,19 +79,25 @@ Public Class ConvertTests
     Public Sub ALogoIsOverlaidInItsCorner()
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = BlackClip("logo.mp4")
-        f.txtboxFileLogo.Text = Media("white.png", "-f lavfi -i color=white:s=20x20 -frames:v 1")
         f.lsbVdoType.SelectedItem = "mkv"
-        f.lsbVdoCodex.SelectedIndex = 1
+        Dim logo As String = Media("white.png", "-f lavfi -i color=white:s=20x20 -frames:v 1")
+        OnModal(Sub(fm)
+                    fm.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = logo
+                    fm.AcceptButton.PerformClick()
+                End Sub)
+        f.TabControl1.SelectedTab = f.TabPage4
+        f.btnLoadlogo.PerformClick()
+        Assert.Equal(logo, f.txtboxFileLogo.Text)
         f.Button1.PerformClick()
         Assert.Contains("-filter_complex overlay=""main_w-overlay_w-20:20", f.TextBox1.Text)
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Dim pixels As Byte() = Frame(f.LinkLabel2.Text)
         Assert.True(pixels(30 * 160 + 130) > 200)
         Assert.True(pixels(100 * 160 + 20) < 50)
     End Sub
 
     <Fact>
-    Public Sub AFilterFromTheListChangesTheFrames()
+    Public Sub FiltersFromTheListChangeTheFrames()
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = BlackClip("negative.mp4")
         f.ListBox1.SelectedIndex = 3
@@ -89,11 +105,17 @@ Public Class ConvertTests
         Forms.filtercolor.cmbcolor.SelectedItem = "สี: negative"
         Forms.filtercolor.OK_Button.PerformClick()
         Assert.Equal("สี: negative", f.Listselfilter.Items(0))
+        f.ListBox1.SelectedIndex = 0
+        Raise(f, "ListBox1_DoubleClick")
+        Forms.filterfade.TextBox1.Text = "0"
+        Forms.filterfade.TextBox2.Text = "2"
+        Forms.filterfade.OK_Button.PerformClick()
         f.lsbVdoType.SelectedItem = "mkv"
         f.lsbVdoCodex.SelectedIndex = 1
         f.Button1.PerformClick()
         Assert.Contains("curves=negative", f.TextBox1.Text)
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Contains("fade=out:50:50", f.TextBox1.Text)
+        Assert.Equal("", Finish(f))
         Assert.True(Frame(f.LinkLabel2.Text).Min() > 200)
     End Sub
 

@@ -9,7 +9,7 @@ Public Class CutTests
         Forms.Dialog2.OK_Button.PerformClick()
         Assert.Equal(" -ss 1 -to 3 ", f.labcroptime.Text)
         Assert.Contains("-ss 1 -to 3", f.TextBox1.Text)
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Dim length As Double = Val(Probe(f.LinkLabel2.Text, "-show_entries format=duration"))
         Assert.InRange(length, 1.5, 2.5)
     End Sub

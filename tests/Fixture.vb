@@ -93,14 +93,16 @@ Public Module Fixture
         Assert.True(done(), "timed out")
     End Sub
 
-    ''' <summary>Waits for Bgw1's work and returns what Labelprog1 says of it.</summary>
+    ''' <summary>Waits for Bgw1's work and returns what a failure's MsgBox said, or "".</summary>
     Public Function Finish(f As Form1) As String
+        Dim failure As Timer = Answer("", DialogResult.OK)
         WaitFor(Function() Not f.Bgw1.IsBusy)
-        Return f.Labelprog1.Text
+        failure.Stop()
+        Return Answered
     End Function
 
     ''' <summary>Runs each act in turn on the next modal window that opens, from a timer.</summary>
-    Public Sub OnModal(ParamArray acts() As Action(Of Form))
+    Public Function OnModal(ParamArray acts() As Action(Of Form)) As Timer
         Dim t As New Timer() With {.Interval = 100}
         Dim queue As New Queue(Of Action(Of Form))(acts)
         Dim done As New List(Of Form)
@@ -115,7 +117,8 @@ Public Module Fixture
                                Next
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     ''' <summary>
     ''' Answers the next modal windows (MsgBox, MessageBox, InputBox, folder dialog), one for each
@@ -123,9 +126,9 @@ Public Module Fixture
     ''' Answered keeps their captions and messages.
     ''' </summary>
     Public Answered As String
-    Public Sub Answer(text As String, ParamArray results() As DialogResult)
+    Public Function Answer(text As String, ParamArray results() As DialogResult) As Timer
         Answered = ""
-        OnModal(Array.ConvertAll(results, Function(result) New Action(Of Form)(
+        Return OnModal(Array.ConvertAll(results, Function(result) New Action(Of Form)(
             Sub(fm)
                 Dim message = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Answered &= fm.Text & " " & If(message Is Nothing, "", message.GetValue(fm)) & vbLf
@@ -134,5 +137,5 @@ Public Module Fixture
                 Next
                 fm.DialogResult = result
             End Sub)))
-    End Sub
+    End Function
 End Module

@@ -4,7 +4,7 @@ Public Class ToolsTests
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = Media("half.mp4", "-f lavfi -i color=white:s=80x120:r=25:d=4,pad=160:120:0:0:black -c:v libx264 -pix_fmt yuv420p")
         f.กลบหวแนวนอนToolStripMenuItem.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Dim pixels As Byte() = Frame(Path.Combine(Path.GetDirectoryName(f.txtbxFilename.Text), "half_new.mp4"))
         Assert.True(pixels(60 * 160 + 10) < 50 And pixels(60 * 160 + 150) > 200)
     End Sub
@@ -14,7 +14,7 @@ Public Class ToolsTests
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = BlackClip("mute.mp4")
         f.removesoundToolStripMenuItem.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal("video", Streams(f.LinkLabel2.Text))
     End Sub
 
@@ -25,7 +25,7 @@ Public Class ToolsTests
         Answer("2", DialogResult.OK)
         f.ตดชวงแรกออกToolStripMenuItem.PerformClick()
         Assert.Contains(" -ss 2 ", f.TextBox1.Text)
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.InRange(Val(Probe(f.LinkLabel2.Text, "-show_entries format=duration")), 1.5, 2.5)
     End Sub
 
@@ -33,11 +33,13 @@ Public Class ToolsTests
     Public Sub CutTheStartRefusesMoreSecondsThanTheClipHas()
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = BlackClip("cut.mp4")
-        Answer("9", DialogResult.OK, DialogResult.OK)
-        f.ตดชวงแรกออกToolStripMenuItem.PerformClick()
-        Assert.Contains("มากกว่าความยาวของไฟล์ที่โหลด", Answered)
-        Assert.False(f.Bgw1.IsBusy)
-        Assert.Equal("", f.TextBox1.Text)
+        For Each cut As String In {"9", "1m"}
+            Answer(cut, DialogResult.OK, DialogResult.OK)
+            f.ตดชวงแรกออกToolStripMenuItem.PerformClick()
+            Assert.Contains("มากกว่าความยาวของไฟล์ที่โหลด", Answered)
+            Assert.False(f.Bgw1.IsBusy)
+            Assert.Equal("", f.TextBox1.Text)
+        Next
     End Sub
 
     <Fact>
@@ -46,7 +48,7 @@ Public Class ToolsTests
         f.txtbxFilename.Text = Media("long.mp4", "-f lavfi -i color=black:s=64x48:r=5:d=100 -c:v libx264 -g 25")
         Answer("1", DialogResult.OK)
         f.ตดแบงวดโอToolStripMenuItem.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Dim parts As String() = Directory.GetFiles(Path.GetDirectoryName(f.txtbxFilename.Text), "long_new*.mp4")
         Assert.Equal(2, parts.Length)
     End Sub
@@ -59,9 +61,12 @@ Public Class ToolsTests
             f.แปลงวดโอเปนภาพGIFToolStripMenuItem.PerformClick()
             Forms.gif_dialog.cmbGifqu.SelectedIndex = quality
             Forms.gif_dialog.OK_Button.PerformClick()
-            Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+            Assert.Equal("", Finish(f))
             Dim gif As String = Path.ChangeExtension(f.txtbxFilename.Text, "GIF")
             Assert.Equal("gif,640,480", Probe(gif, "-show_entries stream=codec_name,width,height"))
+            f.Button1.PerformClick()
+            Assert.Equal("", Finish(f))
+            Assert.EndsWith(".mp4", f.LinkLabel2.Text)
         Next
     End Sub
 
@@ -80,7 +85,7 @@ Public Class ToolsTests
         f.lsbVdoType.SelectedItem = "mkv"
         Answer("", DialogResult.Yes)
         f.Button1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         Assert.Equal(folder & "\_newfile", f.LinkLabel2.Text)
         For Each name As String In {"a", "b"}
             Assert.Equal("video,audio", Streams(Path.Combine(folder, "_newfile", name & ".mkv")))
@@ -97,8 +102,7 @@ Public Class ToolsTests
         WaitFor(Function() f.btnCancel.Visible AndAlso Not f.Button1.Enabled)
         f.btnCancel.PerformClick()
         Assert.False(f.Bgw1.IsBusy)
-        Assert.Equal("ยกเลิกการทำงานแล้ว", f.Labelprog1.Text)
-        Assert.True(f.Button1.Enabled And Not f.btnCancel.Visible)
+        Assert.True(f.Button1.Enabled And Not f.btnCancel.Visible And Not f.Labelprog1.Visible)
     End Sub
 
     <Fact>
@@ -106,9 +110,9 @@ Public Class ToolsTests
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = Media("withsub.mkv", "-f lavfi -i color=black:s=64x48:d=4 -i """ & ConvertTests.Srt() & """ -c:v libx264 -c:s srt")
         f.เปนไฟลSrtToolStripMenuItem1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         f.เปนไฟลAssToolStripMenuItem1.PerformClick()
-        Assert.Equal("ทำงานเสร็จแล้ว 100%", Finish(f))
+        Assert.Equal("", Finish(f))
         For Each ext As String In {"srt", "ass"}
             Assert.Contains("HELLO THERE", IO.File.ReadAllText(Path.ChangeExtension(f.txtbxFilename.Text, ext)))
         Next
