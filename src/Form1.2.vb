@@ -115,7 +115,7 @@ Partial Public Class Form1
                 tmpok = MessageBox.Show("โปรแกรมจะทำงานตามค่าต่างๆที่เลือกไว้ กับไฟล์ทั้งหมดในโฟลเดอร์ที่โหลดใส่", "กรุณายืนยันก่อน", MessageBoxButtons.YesNo)
                 If tmpok = Windows.Forms.DialogResult.Yes Then
                     ' The worker starts only when foldertosave is 1. Cancelling the folder dialog
-                    ' sets it to 0, and the save-beside-source branch leaves it as it was.
+                    ' sets it to 0; for the save-beside-source branch Checkpara sets it to 1.
                     If foldertosave = 1 Then
                         Bgw1.RunWorkerAsync()
                     End If

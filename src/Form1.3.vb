@@ -14,8 +14,8 @@ Partial Public Class Form1
 
         Dim filename As String = txtbxFilename.Text
         Dim filexten As String = Path.GetExtension(txtbxFilename.Text)
-        ' Replace removes every occurrence of the extension text, not only the trailing one.
-        Dim outputfilename As String = Replace(txtbxFilename.Text, filexten, "")
+        ' Only the trailing extension is cut off.
+        Dim outputfilename As String = txtbxFilename.Text.Substring(0, txtbxFilename.Text.Length - filexten.Length)
 
         Dim filelogoin, filesoundin, filesubtitlein As String
         Dim soundin0, soundin1 As String
@@ -180,6 +180,10 @@ Partial Public Class Form1
                 Else
                     sndout = " -af aformat=s16:44100"
                 End If
+                ' ffmpeg keeps only the last audio filter option, so the volume goes ahead of the
+                ' format in one option.
+                If volumeset <> "" Then sndout = volumeset.TrimEnd() + sndout.Replace(" -af ", ",")
+                volumeset = ""
         End Select
 
         If labvodbtrate.Text.Contains("b/s") = True Then
@@ -259,7 +263,7 @@ Partial Public Class Form1
         End If
 
         If String.IsNullOrEmpty(txtboxfileSound1.Text) = False Then
-            ' xsindex counts extra inputs in the order sound file, logo, subtitle file. Each -map
+            ' xsindex counts extra inputs in the order sound file, subtitle file, logo. Each -map
             ' below uses that count as the input number.
             xsindex = 1
             filesoundin = " -i " + Chr(34) + txtboxfileSound1.Text + Chr(34) + " " 'ไฟล์เสียงใส่เข้ามา
@@ -312,16 +316,16 @@ Partial Public Class Form1
             If String.IsNullOrEmpty(lsbsubtitle1) = False Then lsbsubtitle1 = lsbsubtitle1 + " -c:s copy "
         End If
 
-        If String.IsNullOrEmpty(txtboxFileLogo.Text) = False Then
-            xsindex = xsindex + 1
-            ipsnd0 = ipsnd0 + "-map " + xsindex.ToString() + ":0 "
-        End If
-
         If String.IsNullOrEmpty(txtboxSubtitle.Text) = False And radSubtitle1.Checked = True Then
             xsindex = xsindex + 1
             filesubtitlein = " -i " + Chr(34) + txtboxSubtitle.Text + Chr(34) 'ไฟล์ซับไตเติ้ล
             subtitle = " -map " + xsindex.ToString() + ":0 "
             If vdotype = "mp4" Then subtitle = subtitle + " -c:s mov_text "
+        End If
+
+        If String.IsNullOrEmpty(txtboxFileLogo.Text) = False Then
+            xsindex = xsindex + 1
+            ipsnd0 = ipsnd0 + "-map " + xsindex.ToString() + ":0 "
         End If
 
 
@@ -491,7 +495,7 @@ Partial Public Class Form1
         If vdotype = "JPG" Then
             ' JPG output becomes a numbered image sequence, such as clip1.jpg and clip2.jpg. Only
             ' the input and output are kept.
-            outputfilename = outputfile.Replace(".JPG" + Chr(34), "")
+            outputfilename = Replace(outputfile, ".JPG" + Chr(34), "", 1, -1, CompareMethod.Text)
             outputfile = outputfilename + "%d.jpg" + Chr(34)
             paratxt = filename + " " + outputfile
         End If

@@ -239,8 +239,10 @@ Partial Public Class Form1
         End Select
 
 
-        ' The quotes keep the whole drawtext as one argument.
-        shfilsel = shfilsel & "," & "drawtext=" & """" & "fontsize=" & filt(3) & ":fontcolor=" & filt(5) & fnttype & ":text=" & filt(1) & pst & nowtm & fntstl & entimeout & """"
+        ' The quotes keep the whole drawtext as one argument. The text is quoted for the filter
+        ' graph, with its colons, quotes and double quotes escaped, and drawn as typed: a "%"
+        ' starts no expansion.
+        shfilsel = shfilsel & "," & "drawtext=" & """" & "fontsize=" & filt(3) & ":fontcolor=" & filt(5) & fnttype & ":text='" & filt(1).Replace("'", "\'\''").Replace(":", "\:").Replace("""", "\""") & "':expansion=none" & pst & nowtm & fntstl & entimeout & """"
 
         Return shfilsel
     End Function

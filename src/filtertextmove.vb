@@ -10,15 +10,16 @@ Public Class filtertextmove
         Dim temp As String
         Dim ptype As String = lstbxtmv.SelectedItem.ToString
 
-        If String.IsNullOrEmpty(txtbmove.Text) = False Then
+        ' A "|" in the typed text or font would shift every later field of the record, so it is
+        ' refused like an empty text.
+        If String.IsNullOrEmpty(txtbmove.Text) = False And Not (txtbmove.Text & txtbxftfont.Text).Contains("|") Then
 
             ' The designer text "edit" marks a new entry, and any other text is a stored record.
             ' Ticking add_to_new_text appends a copy and leaves the edited entry in place.
             If value_keeper.Text = "edit" Or add_to_new_text.Checked = True Then
                 ' Field order must match the indexes Load reads back: 8 is the text colour index,
-                ' 15 the outline colour index and 16 the thickness. A "|" in any typed text shifts
-                ' every later field when the record is split. Every combo box needs a selection
-                ' here, which Load provides.
+                ' 15 the outline colour index and 16 the thickness. Every combo box needs a
+                ' selection here, which Load provides.
                 Form1.Listselfilter.Items.Add(ptype & "|" & txtbmove.Text & "|" & txtbxftfont.Text & "|" & txtbxfntsize.Text & "|" & txtbxtxsec.Text & "|" & txtbtxcolor.SelectedItem.ToString & "|" & txtbxtxspeed.Text & "|" & cmbtextpos.SelectedItem.ToString & "|" & txtbtxcolor.SelectedIndex & "|" & txtstop.Text & "|" & value_pos_x.Text & "|" & value_pos_y.Text & "|" & shdw_bder_box.SelectedItem.ToString & "|" & color_listbx.SelectedItem.ToString & "|" & shdw_bder_box.SelectedIndex & "|" & color_listbx.SelectedIndex & "|" & txtborder_thick.Text)
 
             Else

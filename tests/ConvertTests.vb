@@ -79,6 +79,8 @@ Public Class ConvertTests
     Public Sub ALogoIsOverlaidInItsCorner()
         Dim f As Form1 = NewForm1()
         f.txtbxFilename.Text = BlackClip("logo.mp4")
+        f.txtboxSubtitle.Text = Srt()
+        f.radSubtitle1.Checked = True
         f.lsbVdoType.SelectedItem = "mkv"
         Dim logo As String = Media("white.png", "-f lavfi -i color=white:s=20x20 -frames:v 1")
         OnModal(Sub(fm)
@@ -91,6 +93,7 @@ Public Class ConvertTests
         f.Button1.PerformClick()
         Assert.Contains("-filter_complex overlay=""main_w-overlay_w-20:20", f.TextBox1.Text)
         Assert.Equal("", Finish(f))
+        Assert.Equal("video,audio,subtitle", Streams(f.LinkLabel2.Text))
         Dim pixels As Byte() = Frame(f.LinkLabel2.Text)
         Assert.True(pixels(30 * 160 + 130) > 200)
         Assert.True(pixels(100 * 160 + 20) < 50)
@@ -117,6 +120,31 @@ Public Class ConvertTests
         Assert.Contains("fade=out:50:50", f.TextBox1.Text)
         Assert.Equal("", Finish(f))
         Assert.True(Frame(f.LinkLabel2.Text).Min() > 200)
+    End Sub
+
+    <Fact>
+    Public Sub TextFromTheListIsDrawnWithItsMarks()
+        Dim f As Form1 = NewForm1()
+        f.txtbxFilename.Text = BlackClip("words.mp4")
+        f.ListBox1.SelectedIndex = 5
+        Raise(f, "ListBox1_DoubleClick")
+        Dim text As filtertextmove = Forms.filtertextmove
+        Dim font As String = "/usr/share/fonts/truetype/dejavu/DejaVuSans.ttf"
+        text.txtbxftfont.Text = font
+        text.txtbmove.Text = "A|B"
+        text.OK_Button.PerformClick()
+        Assert.Equal(0, f.Listselfilter.Items.Count)
+        text.txtbmove.Text = "1:2, ""A'B"" 5%"
+        text.OK_Button.PerformClick()
+        f.lsbVdoType.SelectedItem = "mkv"
+        f.lsbVdoCodex.SelectedIndex = 1
+        f.Button1.PerformClick()
+        Assert.Equal("", Finish(f))
+        Dim words As String = Path.Combine(Work, "words", "words.txt")
+        Dim drawn As String = Path.Combine(Work, "words", "drawn.mkv")
+        IO.File.WriteAllText(words, text.txtbmove.Text)
+        Run("ffmpeg", "-v error -y -i """ & f.txtbxFilename.Text & """ -vf drawtext=fontsize=40:fontcolor=White:fontfile=" & font & ":textfile=" & words & ":expansion=none:x=main_w-(text_w+20):y=20:shadowx=5:shadowy=5 " & drawn)
+        Assert.Equal(Frame(drawn), Frame(f.LinkLabel2.Text))
     End Sub
 
     Friend Shared Function Srt() As String
