@@ -2,7 +2,7 @@ Public Class Dialog2
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' The end must come after the start and stay within the loaded clip, which is 0 seconds
         ' long when nothing is loaded.
-        If Val(txtbxend.Text) <= Val(txtbxsrt.Text) Or Val(txtbxend.Text) > Form1.totolseconds() Then
+        If Val(txtbxend.Text) <= Val(txtbxsrt.Text) Or Val(txtbxend.Text) > Form1.totalseconds() Then
             MsgBox("เวลาที่ใส่ไม่ถูกต้อง หรือยาวเกินเวลาของไฟล์ต้นฉบับ")
             Exit Sub
         End If

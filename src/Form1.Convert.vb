@@ -146,7 +146,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs what Button1_Click prepared: ffmpeg with TextBox1's arguments, or temp.bat through the
     ''' command interpreter for a folder and the fine GIF. Each "time=" ffmpeg prints is reported
-    ''' as a share of totoalsec; the exit code is the result.
+    ''' as a share of totalsec; the exit code is the result.
     ''' </summary>
     Private Sub Bgw1_DoWork(sender As Object, e As DoWorkEventArgs) Handles Bgw1.DoWork
         Dim progline As String
@@ -160,14 +160,14 @@ Partial Public Class Form1
         ffmpg.StartInfo.UseShellExecute = False
         ffmpg.StartInfo.CreateNoWindow = True
         ffmpg.StartInfo.RedirectStandardError = True
-        totolseconds()
+        totalseconds()
         ffmpg.Start()
         Bgw1.ReportProgress(0)
         progline = ffmpg.StandardError.ReadLine()
         Do Until progline Is Nothing
-            If progline.Contains("time=") And totoalsec > 0 Then
+            If progline.Contains("time=") And totalsec > 0 Then
                 Dim hms() As String = Split(Regex.Match(progline, "time=([\d:.]+)").Groups(1).Value, ":")
-                If hms.Length = 3 Then Bgw1.ReportProgress(Math.Min(100, Int((Val(hms(0)) * 3600 + Val(hms(1)) * 60 + Val(hms(2))) * 100 / totoalsec)))
+                If hms.Length = 3 Then Bgw1.ReportProgress(Math.Min(100, Int((Val(hms(0)) * 3600 + Val(hms(1)) * 60 + Val(hms(2))) * 100 / totalsec)))
             End If
             progline = ffmpg.StandardError.ReadLine()
         Loop

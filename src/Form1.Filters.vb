@@ -82,7 +82,7 @@ Partial Public Class Form1
         Dim filt() As String = Split(lstfilt, ":")
 
         ' Total frames, truncated: 25 fps times 10.5 s gives 262.
-        Dim frms As Integer = CInt(Int(Val(labipfps.Text) * totoalsec))
+        Dim frms As Integer = CInt(Int(Val(labipfps.Text) * totalsec))
 
 
         ' The color option is added only when a color was chosen.
@@ -176,8 +176,8 @@ Partial Public Class Form1
 
             ' An end of "จบ" reads as 0 in Val, so here the window runs to the clip length.
             If Val(pststart) > 0 And filt(9) = "จบ" Then
-                totolseconds()
-                entimeout = ":enable='between(t," & pststart & "," & totoalsec & ")'"
+                totalseconds()
+                entimeout = ":enable='between(t," & pststart & "," & totalsec & ")'"
 
             End If
 
@@ -260,7 +260,7 @@ Partial Public Class Form1
         If Not String.IsNullOrEmpty(txtbxFilename.Text) Then
 
 
-            totolseconds()
+            totalseconds()
 
             ' Dialog1 is reused as a viewer by hiding its own controls.
             Dialog1.btnFFmlocat.Visible = False
@@ -279,7 +279,7 @@ Partial Public Class Form1
             Dialog1.TextBox1.Size = New Point(366, 200)
             Dialog1.TopMost = True
             Dialog1.Show()
-            Dialog1.TextBox1.Text = txtbxFilename.Text & vbCrLf & labipfilesize.Text & vbCrLf & labInputcodec.Text & vbCrLf & labInputlengh.Text & vbCrLf & labInputsndtrck.Text & vbCrLf & labInputsubtitle.Text & vbCrLf & "เฟรมต่อวินาที: " & labipfps.Text & vbCrLf & "จำนวนเฟรม: " & Int(Val(labipfps.Text) * totoalsec) & vbCrLf & labvodbtrate.Text & vbCrLf & putvdorotte
+            Dialog1.TextBox1.Text = txtbxFilename.Text & vbCrLf & labipfilesize.Text & vbCrLf & labInputcodec.Text & vbCrLf & labInputlengh.Text & vbCrLf & labInputsndtrck.Text & vbCrLf & labInputsubtitle.Text & vbCrLf & "เฟรมต่อวินาที: " & labipfps.Text & vbCrLf & "จำนวนเฟรม: " & Int(Val(labipfps.Text) * totalsec) & vbCrLf & labvodbtrate.Text & vbCrLf & putvdorotte
         End If
 
     End Sub

@@ -138,7 +138,7 @@ Partial Public Class Form1
                 End If
             End If
         Next
-        totolseconds()
+        totalseconds()
 
         labInputsndtrck.Text = "แทร็คเสียง: " & ipaudiocnt
         labInputsubtitle.Text = "ซับไตเติ้ล: " & ipsubtitlecnt
@@ -152,14 +152,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sets totoalsec to the whole seconds of ipduration and returns it: "00:01:30.50" gives 90,
+    ''' Sets totalsec to the whole seconds of ipduration and returns it: "00:01:30.50" gives 90,
     ''' and no loaded file gives 0.
     ''' </summary>
-    Public Function totolseconds() As Integer
+    Public Function totalseconds() As Integer
         Dim hms() As String = Split(ipduration & "", ":")
-        totoalsec = 0
-        If hms.Length = 3 Then totoalsec = Int(Val(hms(0)) * 3600 + Val(hms(1)) * 60 + Val(hms(2)))
-        Return totoalsec
+        totalsec = 0
+        If hms.Length = 3 Then totalsec = Int(Val(hms(0)) * 3600 + Val(hms(1)) * 60 + Val(hms(2)))
+        Return totalsec
     End Function
 
     ''' <summary>
@@ -212,12 +212,12 @@ Partial Public Class Form1
             MsgBox("ใส่เวลาไม่ถูกต้อง")
             togifselsq = 0
         End If
-        ' Called before totoalsec is read below.
-        totolseconds()
+        ' Called before totalsec is read below.
+        totalseconds()
 
         ' If the start plus the duration runs past the source length, the start also falls back to
         ' 0, but the duration is kept.
-        If (togifselsq + gifsplit(1)) > totoalsec Then
+        If (togifselsq + gifsplit(1)) > totalsec Then
             MsgBox("เวลาที่ใส่ยาวเกินเวลาของวิดีโอต้นฉบับ")
             togifselsq = 0
         End If
@@ -306,15 +306,15 @@ Partial Public Class Form1
 
     Private Sub ตดแบงวดโอToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ตดแบงวดโอToolStripMenuItem.Click
         clstoolval()
-        totolseconds()
+        totalseconds()
         If Not String.IsNullOrEmpty(txtbxFilename.Text) Then
             ' Files of 90 seconds or less are refused.
-            If totoalsec > 90 Then
+            If totalsec > 90 Then
                 Dim vdopart As Object = InputBox("ระบุช่วงเวลาเป็นจำนวนนาที แต่ละวิดีโอจะถูกแบ่งเฉลี่ยตามเวลาให้เกือบเท่าๆกัน", "ตัดแบ่งตามนาที", 10)
                 ' Cancel returns "", and non-numeric or zero input gives a Val of 0. Both are
                 ' rejected.
                 If Not String.IsNullOrEmpty(vdopart) And (Val(vdopart) > 0) Then
-                    If (vdopart * 60 > totoalsec) Then
+                    If (vdopart * 60 > totalsec) Then
                         MsgBox("นาทีที่ใส่ มากกว่าความยาวของไฟล์ที่โหลด")
                         Return
                     Else
@@ -344,7 +344,7 @@ Partial Public Class Form1
         Dim xcutsec As Short
 
         clstoolval()
-        totolseconds()
+        totalseconds()
         If Not String.IsNullOrEmpty(txtbxFilename.Text) Then
             ' Accepts seconds ("70") or minutes with an m suffix ("30m" becomes -ss 1800). Cancel
             ' returns "", and then nothing runs.
@@ -355,7 +355,7 @@ Partial Public Class Form1
                     xcutsec = Val(cutsec) * 60
                     cutsec = xcutsec.ToString
                 End If
-                If Val(cutsec) > totoalsec Then
+                If Val(cutsec) > totalsec Then
                     MsgBox("วินาทีที่ใส่ มากกว่าความยาวของไฟล์ที่โหลด")
                     Return
                 Else

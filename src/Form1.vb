@@ -45,7 +45,7 @@ Partial Public Class Form1
     ''' Nothing until assigned, with the same caution as cmdbat.
     ''' </summary>
     Public ipduration As String
-    Dim totoalsec As Integer
+    Dim totalsec As Integer
     Dim playtime As Integer
 
     Dim playsndorfil As Short = 1

@@ -8,6 +8,6 @@ Public Class StartTests
         Assert.Equal("mp4", f.lsbVdoType.SelectedItem)
         Assert.Equal(0, f.lsbVdoCodex.SelectedIndex)
         Assert.False(f.ckbSndonly.Checked)
-        Assert.Equal(0, f.totolseconds())
+        Assert.Equal(0, f.totalseconds())
     End Sub
 End Class
