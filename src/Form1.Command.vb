@@ -17,23 +17,23 @@ Partial Public Class Form1
         ' Only the trailing extension is cut off.
         Dim outputfilename As String = txtbxFilename.Text.Substring(0, txtbxFilename.Text.Length - filexten.Length)
 
-        Dim filelogoin, filesoundin, filesubtitlein As String
+        Dim filesoundin, filesubtitlein As String
         Dim soundin0, soundin1 As String
-        Dim fuchlogo, logoin As String
-        Dim ipsnd0 As String
+        Dim cropset, logoin As String
+        Dim streammaps As String
         Dim mapchn, soundmix1 As String
         Dim soundmix2 As String = ""
-        Dim xsindex, stns0, stns1, i1 As Integer
-        Dim soundtrack, subtitle, subtitletrack, lsbsubtitle1 As String
+        Dim xsindex, lasttrack, firstaudio, i1 As Integer
+        Dim soundtrack, subtitle, subtitletrack, subtitlemaps As String
         Dim shfilter As String
-        Dim fullscpath As String = ""
-        Dim thaisubpath As String = ""
+        Dim framerate As String = ""
+        Dim vdobitrate As String = ""
         Dim soundext As String = "mp3"
         Dim bitrateout As String = ""
         Dim aspecvdo As String = ""
         Dim volumeset As String = ""
         outputfile = txtbxFilename.Text
-        ipsnd0 = ""
+        streammaps = ""
 
         xsindex = 0
         mapchn = " -map 0:0 "
@@ -89,36 +89,36 @@ Partial Public Class Form1
 
         Select Case cmbframterate.SelectedIndex
             Case 0
-                fullscpath = ""
+                framerate = ""
             Case 1
-                fullscpath = " -r 24"
+                framerate = " -r 24"
             Case 2
-                fullscpath = " -r 25"
+                framerate = " -r 25"
             Case 3
-                fullscpath = " -r 30"
+                framerate = " -r 30"
             Case 4
-                fullscpath = " -r 48"
+                framerate = " -r 48"
             Case 5
-                fullscpath = " -r 50"
+                framerate = " -r 50"
             Case 6
-                fullscpath = " -r 60"
+                framerate = " -r 60"
         End Select
 
         Select Case cmbvdobitrate.SelectedIndex
             Case 0
-                thaisubpath = ""
+                vdobitrate = ""
             Case 1
-                thaisubpath = " -r 24"
+                vdobitrate = " -r 24"
             Case 2
-                thaisubpath = " -r 25"
+                vdobitrate = " -r 25"
             Case 3
-                thaisubpath = " -r 30"
+                vdobitrate = " -r 30"
             Case 4
-                thaisubpath = " -r 48"
+                vdobitrate = " -r 48"
             Case 5
-                thaisubpath = " -r 50"
+                vdobitrate = " -r 50"
             Case 6
-                thaisubpath = " -r 60"
+                vdobitrate = " -r 60"
         End Select
 
         Select Case vdotype
@@ -229,23 +229,22 @@ Partial Public Class Form1
         soundin1 = " "
         soundtrack = " -map 0:"
 
-        stns0 = 0
-        stns1 = 1
+        lasttrack = 0
+        firstaudio = 1
         ' In a video, stream 0 is the picture, so audio tracks start at 1. In an audio-only input
         ' they start at 0. For example, checked tracks 0 and 2 in a video give "-map 0:1 -map
         ' 0:3".
         If labInputcodec.Text.Contains("Audio") Then
-            stns1 = 0
+            firstaudio = 0
         End If
         If ipaudiocnt > 0 Then
 
             For Each i1 In cmblistsndtrck.CheckedIndices
-                soundin0 = soundin0 + soundtrack + (i1 + stns1).ToString()
-                ' stns0 keeps the last checked track. In sound-only mode it selects that single
+                soundin0 = soundin0 + soundtrack + (i1 + firstaudio).ToString()
+                ' lasttrack keeps the last checked track. In sound-only mode it selects that single
                 ' track with a:, which counts audio streams only.
-                stns0 = i1
+                lasttrack = i1
             Next
-            soundin0 = soundin0
 
         Else
             If workmode = "foldervdo" Then
@@ -302,7 +301,6 @@ Partial Public Class Form1
         End If
 
 
-        filelogoin = ""
         filesubtitlein = ""
         subtitletrack = " -map 0:"
         subtitle = ""
@@ -311,9 +309,9 @@ Partial Public Class Form1
             For Each i1 In cmblistsubtitle.CheckedIndices
                 ' Subtitle streams are assumed to follow the video and all audio tracks. For
                 ' example, with 2 audio tracks, subtitle 0 is 0:3.
-                lsbsubtitle1 = lsbsubtitle1 + subtitletrack + (i1 + 1 + cmblistsndtrck.Items.Count).ToString()
+                subtitlemaps = subtitlemaps + subtitletrack + (i1 + 1 + cmblistsndtrck.Items.Count).ToString()
             Next
-            If String.IsNullOrEmpty(lsbsubtitle1) = False Then lsbsubtitle1 = lsbsubtitle1 + " -c:s copy "
+            If String.IsNullOrEmpty(subtitlemaps) = False Then subtitlemaps = subtitlemaps + " -c:s copy "
         End If
 
         If String.IsNullOrEmpty(txtboxSubtitle.Text) = False And radSubtitle1.Checked = True Then
@@ -325,17 +323,16 @@ Partial Public Class Form1
 
         If String.IsNullOrEmpty(txtboxFileLogo.Text) = False Then
             xsindex = xsindex + 1
-            ipsnd0 = ipsnd0 + "-map " + xsindex.ToString() + ":0 "
+            streammaps = streammaps + "-map " + xsindex.ToString() + ":0 "
         End If
 
 
         shfilter = ""
         ' Backslash and colon are special inside a filter argument, so the path is escaped. For
         ' example, C:\a.srt becomes C\\:\\\\a.srt.
-        Dim ss1 As String = Replace(txtboxSubtitle.Text, "\", "\\\\")
-        Dim ss2 As String = Replace(ss1, ":", "\\:")
+        Dim subpath As String = Replace(Replace(txtboxSubtitle.Text, "\", "\\\\"), ":", "\\:")
         If String.IsNullOrEmpty(txtboxSubtitle.Text) = False And radSubtitle2.Checked = True Then
-            shfilter = " -vf subtitles=" + Chr(34) + ss2 + Chr(34)
+            shfilter = " -vf subtitles=" + Chr(34) + subpath + Chr(34)
         End If
 
         logoin = addlogo(txtboxFileLogo.Text)
@@ -348,9 +345,9 @@ Partial Public Class Form1
 
         ' ckbsndst puts the added sound file's track ahead of the original tracks.
         If ckbsndst.Checked = True Then
-            ipsnd0 = mapchn + soundin1 + soundin0 + lsbsubtitle1 + subtitle
+            streammaps = mapchn + soundin1 + soundin0 + subtitlemaps + subtitle
         Else
-            ipsnd0 = mapchn + soundin0 + soundin1 + lsbsubtitle1 + subtitle
+            streammaps = mapchn + soundin0 + soundin1 + subtitlemaps + subtitle
         End If
 
 
@@ -417,10 +414,10 @@ Partial Public Class Form1
             codex = ""
         End If
 
-        fuchlogo = labcroptime.Text
+        cropset = labcroptime.Text
         ' The crop text is used only when it holds a -ss start option.
-        If fuchlogo.Contains("-ss") = False Then
-            fuchlogo = ""
+        If cropset.Contains("-ss") = False Then
+            cropset = ""
         End If
 
         If Listselfilter.Items.Count > 0 And lstvolume.SelectedIndex > 0 Then lstSound.SelectedIndex = 1
@@ -429,7 +426,7 @@ Partial Public Class Form1
         Dim shloverlay As String = ""
         Dim playpara As String = ""
         Dim sdpara As String = ""
-        Dim shrootbat As String = ""
+        Dim overlayquote As String = ""
 
         If String.IsNullOrEmpty(logoin) = False Then
 
@@ -441,7 +438,7 @@ Partial Public Class Form1
             ' by fescape.
             listinput = " -f lavfi " + Chr(34) + "movie=" + fescape(txtbxFilename.Text) + ",pad=[padded];movie=" + fescape(txtboxFileLogo.Text) + "[2];[padded][2]" + overlaypr
             If String.IsNullOrEmpty(shfilter) = False Then shloverlay = shfilter.Replace(" -vf ", ",")
-            shrootbat = Chr(34)
+            overlayquote = Chr(34)
 
         Else
             listinput = " -i " + Chr(34) + txtbxFilename.Text + Chr(34)
@@ -449,7 +446,7 @@ Partial Public Class Form1
         End If
 
         filteradded()
-        playpara = listinput + shloverlay + shrootbat
+        playpara = listinput + shloverlay + overlayquote
         If playpara.Contains("-vf") = False And playpara.Contains("padded") = False Then
             ' shfilsel is taken to begin with one separator character, which Substring(1) drops
             ' when it becomes the first -vf.
@@ -458,24 +455,24 @@ Partial Public Class Form1
 
         ' Preview window size and seek step for the player command shown in TextBox2.
         sdpara = " -x 800 -y 600"
-        TextBox2.Text = sdpara + listinput + RTrim(shloverlay) + shfilsel + shrootbat + soundmix1 + " -seek_interval 10 -window_title กดปุ่มเลื่อนซ้ายหรือขวาเพื่อเลื่อนวีดีโอ"
+        TextBox2.Text = sdpara + listinput + RTrim(shloverlay) + shfilsel + overlayquote + soundmix1 + " -seek_interval 10 -window_title กดปุ่มเลื่อนซ้ายหรือขวาเพื่อเลื่อนวีดีโอ"
 
 
         If ckbSndonly.Checked = True Then
             codex = ""
-            ipsnd0 = ""
+            streammaps = ""
             ' Sound-only output uses -vn and a single audio track, and ignores codec and stream
             ' maps.
-            paratxt = filename + " -vn -map a:" + stns0.ToString() + " " + sndout + fuchlogo + bitrateout + seccut + soundmix2 + volumeset + " " + outputsndfile
+            paratxt = filename + " -vn -map a:" + lasttrack.ToString() + " " + sndout + cropset + bitrateout + seccut + soundmix2 + volumeset + " " + outputsndfile
             If workmode = "singlevdo" Then LinkLabel2.Text = Replace(outputsndfile, Chr(34), "")
         Else
-            ' The quote opened after overlay= is closed by shrootbat, so the following filters
+            ' The quote opened after overlay= is closed by overlayquote, so the following filters
             ' stay inside one quoted argument.
             If logoin.Contains("overlay") = True Then logoin = logoin.Replace("overlay=", "overlay=" + Chr(34))
             ' When a filter option already exists, the scale joins it with a comma instead of
             ' adding another -vf.
             If (logoin.Contains("filter_complex") Or logoin.Contains("-vf") Or shfilter.Contains("-vf") Or shfilsel.Contains("-vf")) AndAlso lsbVdoSize.SelectedIndex > 0 Then vdosize = vdosize.Replace(" -vf ", ",")
-            paratxt = filename + filesoundin + filesubtitlein + logoin + shfilter + shfilsel + shrootbat + vdosize + ipsnd0 + secsplit + seccut + fuchlogo + vdorotate + " " + codex + aspecvdo + bitrateout + soundmix2 + volumeset + " " + outputfile
+            paratxt = filename + filesoundin + filesubtitlein + logoin + shfilter + shfilsel + overlayquote + vdosize + streammaps + secsplit + seccut + cropset + vdorotate + " " + codex + aspecvdo + bitrateout + soundmix2 + volumeset + " " + outputfile
             If workmode = "singlevdo" Then LinkLabel2.Text = Replace(outputfile, Chr(34), "")
 
         End If

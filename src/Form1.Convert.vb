@@ -64,10 +64,10 @@ Partial Public Class Form1
 
     End Sub
     Public Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim tmpvdotype As String
+        Dim tmpcodex As String
         ' These three calls need a selected item in each list, otherwise ToString fails.
         ' Form1_Load sets each list to index 0, so this holds after load.
-        tmpvdotype = lsbVdoCodex.SelectedItem.ToString()
+        tmpcodex = lsbVdoCodex.SelectedItem.ToString()
         Dim tmpvdosize As String
         tmpvdosize = lsbVdoSize.SelectedItem.ToString()
         Dim tmpsndtype As String
@@ -96,13 +96,13 @@ Partial Public Class Form1
                 End If
 
                 cmdbat2 = """" & txtbxFilename.Text & "\*.*" & """) do "
-                TextBox1.Text = Checkpara(txtbxFilename.Text, tmpvdotype, tmpvdosize, tmpsndtype, CheckBox1.Checked)
+                TextBox1.Text = Checkpara(txtbxFilename.Text, tmpcodex, tmpvdosize, tmpsndtype, CheckBox1.Checked)
                 ' The file is written to a relative path, so temp.bat lands in the current working
                 ' directory. It is overwritten on every run and uses the system default ANSI code
                 ' page, not UTF-8.
                 My.Computer.FileSystem.WriteAllText("temp.bat", cmdbat & cmdbat2 & """" & labFmpgDir.Text & """" & TextBox1.Text, False, System.Text.Encoding.Default)
             ElseIf workmode = "singlevdo" Then
-                TextBox1.Text = Checkpara(txtbxFilename.Text, tmpvdotype, tmpvdosize, tmpsndtype, CheckBox1.Checked)
+                TextBox1.Text = Checkpara(txtbxFilename.Text, tmpcodex, tmpvdosize, tmpsndtype, CheckBox1.Checked)
             End If
 
             ' This runs after temp.bat has already been written, so a missing encoder still leaves
