@@ -76,8 +76,8 @@ Public Class Dialog1
     End Sub
 
     Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ffm As Array
-        Dim str As String = ""
+        Dim configlines As String()
+        Dim savedtype As String = ""
         ' These are relative to the current directory. A valid config.ini read below overrides
         ' them.
         If My.Computer.FileSystem.FileExists("ffmpeg.exe") Then
@@ -92,26 +92,26 @@ Public Class Dialog1
             Form1.ffmplayexis = "exist"
         End If
         If My.Computer.FileSystem.FileExists("config.ini") Then
-            ffm = System.IO.File.ReadAllLines("config.ini", System.Text.Encoding.Default)
+            configlines = System.IO.File.ReadAllLines("config.ini", System.Text.Encoding.Default)
             ' A third line holds the saved format, with or without the "file=" prefix.
-            If ffm.Length > 2 Then
+            If configlines.Length > 2 Then
 
-                str = Replace(ffm(2).ToString(), "file=", "")
+                savedtype = Replace(configlines(2), "file=", "")
             End If
             ' Both path lines are needed. A config with only one line leaves the current-directory
             ' defaults in place.
-            If ffm.Length > 1 Then
+            If configlines.Length > 1 Then
                 ' The file name match is case-sensitive, so "FFMPEG.EXE" is rejected.
-                If System.IO.Path.GetFileName(ffm(0).ToString()) = "ffmpeg.exe" And My.Computer.FileSystem.FileExists(ffm(0).ToString()) Then
+                If System.IO.Path.GetFileName(configlines(0)) = "ffmpeg.exe" And My.Computer.FileSystem.FileExists(configlines(0)) Then
                     Form1.ffmpegexis = "exist"
 
-                    Label1.Text = ffm(0).ToString()
+                    Label1.Text = configlines(0)
                 Else
                     Form1.labFfmLocat.Visible = True
 
                 End If
-                If System.IO.Path.GetFileName(ffm(1).ToString()) = "ffplay.exe" And My.Computer.FileSystem.FileExists(ffm(1).ToString()) Then
-                    Label2.Text = ffm(1).ToString()
+                If System.IO.Path.GetFileName(configlines(1)) = "ffplay.exe" And My.Computer.FileSystem.FileExists(configlines(1)) Then
+                    Label2.Text = configlines(1)
                     Form1.ffmplayexis = "exist"
                 Else
                     Label2.Text = "ยังไม่ได้กำหนด"
@@ -120,43 +120,43 @@ Public Class Dialog1
             End If
             ' These indexes must follow the item order in the combo box list. An unknown or empty
             ' format falls back to index 0.
-            If str = "mp4" Then
+            If savedtype = "mp4" Then
                 lsbVdoType.SelectedIndex = 0
-            ElseIf str = "mkv" Then
+            ElseIf savedtype = "mkv" Then
                 lsbVdoType.SelectedIndex = 1
-            ElseIf str = "avi" Then
+            ElseIf savedtype = "avi" Then
                 lsbVdoType.SelectedIndex = 2
-            ElseIf str = "mov" Then
+            ElseIf savedtype = "mov" Then
                 lsbVdoType.SelectedIndex = 3
-            ElseIf str = "wmv" Then
+            ElseIf savedtype = "wmv" Then
                 lsbVdoType.SelectedIndex = 4
-            ElseIf str = "webm" Then
+            ElseIf savedtype = "webm" Then
                 lsbVdoType.SelectedIndex = 5
-            ElseIf str = "mp3" Then
+            ElseIf savedtype = "mp3" Then
                 lsbVdoType.SelectedIndex = 6
-            ElseIf str = "m4a" Then
+            ElseIf savedtype = "m4a" Then
                 lsbVdoType.SelectedIndex = 7
-            ElseIf str = "ac3" Then
+            ElseIf savedtype = "ac3" Then
                 lsbVdoType.SelectedIndex = 8
-            ElseIf str = "aac" Then
+            ElseIf savedtype = "aac" Then
                 lsbVdoType.SelectedIndex = 9
-            ElseIf str = "ogg" Then
+            ElseIf savedtype = "ogg" Then
                 lsbVdoType.SelectedIndex = 10
-            ElseIf str = "wav" Then
+            ElseIf savedtype = "wav" Then
                 lsbVdoType.SelectedIndex = 11
-            ElseIf str = "JPG" Then
+            ElseIf savedtype = "JPG" Then
                 lsbVdoType.SelectedIndex = 12
-            ElseIf str = "GIF" Then
+            ElseIf savedtype = "GIF" Then
                 lsbVdoType.SelectedIndex = 13
-            ElseIf str = "dat" Then
+            ElseIf savedtype = "dat" Then
                 lsbVdoType.SelectedIndex = 14
-            ElseIf str = "mpg" Then
+            ElseIf savedtype = "mpg" Then
                 lsbVdoType.SelectedIndex = 15
-            ElseIf str = "3gp" Then
+            ElseIf savedtype = "3gp" Then
                 lsbVdoType.SelectedIndex = 16
-            ElseIf str = "flv" Then
+            ElseIf savedtype = "flv" Then
                 lsbVdoType.SelectedIndex = 17
-            ElseIf str = "flac" Then
+            ElseIf savedtype = "flac" Then
                 lsbVdoType.SelectedIndex = 18
             Else
                 lsbVdoType.SelectedIndex = 0

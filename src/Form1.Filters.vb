@@ -75,7 +75,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Function filterfad(ByVal lstfilt As String) As String
 
-        Dim divi1 As String = ""
+        Dim fadejoin As String = ""
         Dim fadcolor As String = ""
         Dim fad1 As String
         Dim fad2 As String
@@ -99,10 +99,10 @@ Partial Public Class Form1
         If Val(filt(2)) > 0 Then
 
             fad2 = "fade=out:" & Val(filt(1)) * Val(labipfps.Text)
-            Dim sectoout As Integer = CInt(Val(filt(2)) * Val(Val(labipfps.Text)))
+            Dim outframes As Integer = CInt(Val(filt(2)) * Val(Val(labipfps.Text)))
             ' The fade-out ends on the last frame. With 250 frames and 2 s at 25 fps it gives
             ' "fade=out:200:50".
-            fad2 = "fade=out:" & frms - sectoout & ":" & sectoout.ToString & ":" & fadcolor
+            fad2 = "fade=out:" & frms - outframes & ":" & outframes.ToString & ":" & fadcolor
         Else
             fad2 = ""
 
@@ -111,10 +111,10 @@ Partial Public Class Form1
 
         ' The comma is added only when both fades exist.
         If Val(filt(1)) > 0 And Val(filt(2)) > 0 Then
-            divi1 = ","
+            fadejoin = ","
         End If
 
-        shfilsel = shfilsel & "," & fad1 & divi1 & fad2
+        shfilsel = shfilsel & "," & fad1 & fadejoin & fad2
         Return shfilsel
     End Function
 
@@ -147,7 +147,7 @@ Partial Public Class Form1
         ' Bar entry: 0 mode, 1 text, 2 font, 3 size, 4 start, 5 color, 6 travel seconds, 7
         ' position, 9 end, 10-11 custom x/y, 12 style, 13 style color, 16 style size.
         Dim fnttype As String
-        Dim nowtm As String
+        Dim movex As String
         Dim filt() As String = Split(lstfilt, "|")
         Dim fntstl As String
 
@@ -224,17 +224,17 @@ Partial Public Class Form1
         Select Case filt(0)
 
             Case "txt:ขวาไปซ้าย"
-                nowtm = ":x=" & "w-(t-" & pststart & ")*w/" & filt(6)
+                movex = ":x=" & "w-(t-" & pststart & ")*w/" & filt(6)
             Case "txt:ซ้ายไปขวา"
-                nowtm = ":x=" & "(t-" & pststart & ")*w/" & filt(6)
+                movex = ":x=" & "(t-" & pststart & ")*w/" & filt(6)
             Case "txt:บนลงล่าง"
-                nowtm = ":x=" & "(w-text_w)/2"
+                movex = ":x=" & "(w-text_w)/2"
                 pst = ":y=" & "(t-" & pststart & ")*h/" & filt(6)
             Case "txt:ล่างขึ้นบน"
-                nowtm = ":x=" & "(w-text_w)/2"
+                movex = ":x=" & "(w-text_w)/2"
                 pst = ":y=" & "h-(t-" & pststart & ")*h/" & filt(6)
             Case Else
-                nowtm = ""
+                movex = ""
 
         End Select
 
@@ -242,7 +242,7 @@ Partial Public Class Form1
         ' The quotes keep the whole drawtext as one argument. The text is quoted for the filter
         ' graph, with its colons, quotes and double quotes escaped, and drawn as typed: a "%"
         ' starts no expansion.
-        shfilsel = shfilsel & "," & "drawtext=" & """" & "fontsize=" & filt(3) & ":fontcolor=" & filt(5) & fnttype & ":text='" & filt(1).Replace("'", "\'\''").Replace(":", "\:").Replace("""", "\""") & "':expansion=none" & pst & nowtm & fntstl & entimeout & """"
+        shfilsel = shfilsel & "," & "drawtext=" & """" & "fontsize=" & filt(3) & ":fontcolor=" & filt(5) & fnttype & ":text='" & filt(1).Replace("'", "\'\''").Replace(":", "\:").Replace("""", "\""") & "':expansion=none" & pst & movex & fntstl & entimeout & """"
 
         Return shfilsel
     End Function
@@ -250,10 +250,10 @@ Partial Public Class Form1
 
     'ข้อมูลไฟล์
     Private Sub ขอมลไฟลToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ขอมลไฟลToolStripMenuItem.Click
-        Dim putvdorotte As String
+        Dim sizeline As String
         ' The label's design-time text means no size is known yet, so that line is omitted.
         If labvdowh.Text <> "labvdowh" Then
-            putvdorotte = "ขนาด กว้าง x ยาว : " & labvdowh.Text
+            sizeline = "ขนาด กว้าง x ยาว : " & labvdowh.Text
 
         End If
 
@@ -279,7 +279,7 @@ Partial Public Class Form1
             Dialog1.TextBox1.Size = New Point(366, 200)
             Dialog1.TopMost = True
             Dialog1.Show()
-            Dialog1.TextBox1.Text = txtbxFilename.Text & vbCrLf & labipfilesize.Text & vbCrLf & labInputcodec.Text & vbCrLf & labInputlengh.Text & vbCrLf & labInputsndtrck.Text & vbCrLf & labInputsubtitle.Text & vbCrLf & "เฟรมต่อวินาที: " & labipfps.Text & vbCrLf & "จำนวนเฟรม: " & Int(Val(labipfps.Text) * totalsec) & vbCrLf & labvodbtrate.Text & vbCrLf & putvdorotte
+            Dialog1.TextBox1.Text = txtbxFilename.Text & vbCrLf & labipfilesize.Text & vbCrLf & labInputcodec.Text & vbCrLf & labInputlengh.Text & vbCrLf & labInputsndtrck.Text & vbCrLf & labInputsubtitle.Text & vbCrLf & "เฟรมต่อวินาที: " & labipfps.Text & vbCrLf & "จำนวนเฟรม: " & Int(Val(labipfps.Text) * totalsec) & vbCrLf & labvodbtrate.Text & vbCrLf & sizeline
         End If
 
     End Sub
@@ -289,16 +289,16 @@ Partial Public Class Form1
 
     'rmfilter
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-        Dim txvashow As String = ""
-        Dim retxsho As String = ""
+        Dim itemtext As String = ""
+        Dim itemkey As String = ""
         Dim intf As Int16
         intf = Listselfilter.SelectedIndex
 
         If intf >= 0 Then
-            txvashow = Trim(Listselfilter.SelectedItem.ToString)
+            itemtext = Trim(Listselfilter.SelectedItem.ToString)
             ' The item text before the first colon is its key in labfilterused.
-            retxsho = Strings.Left(txvashow, txvashow.IndexOf(":"))
-            labfilterused.Text = labfilterused.Text.Replace(retxsho & ":", "")
+            itemkey = Strings.Left(itemtext, itemtext.IndexOf(":"))
+            labfilterused.Text = labfilterused.Text.Replace(itemkey & ":", "")
             Listselfilter.Items.RemoveAt(intf)
 
         End If
@@ -309,18 +309,18 @@ Partial Public Class Form1
     ''' value label.
     ''' </summary>
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
-        Dim mufil() As String
+        Dim fields() As String
         Dim intf As Int16
         intf = Listselfilter.SelectedIndex
 
         If intf < 0 Then Exit Sub
 
         If Listselfilter.Items(intf).ToString.Contains("fade:") Then
-            mufil = Split(Listselfilter.Items(intf).ToString, ":")
+            fields = Split(Listselfilter.Items(intf).ToString, ":")
             filterfade.Show()
-            filterfade.TextBox1.Text = mufil(1)
-            filterfade.TextBox2.Text = mufil(2)
-            filterfade.cmbfadecolor.SelectedIndex = (filterfade.cmbfadecolor.FindString(mufil(3)))
+            filterfade.TextBox1.Text = fields(1)
+            filterfade.TextBox2.Text = fields(2)
+            filterfade.cmbfadecolor.SelectedIndex = (filterfade.cmbfadecolor.FindString(fields(3)))
             filterfade.Text = "filterfade" & "-" & intf
 
 
@@ -328,12 +328,12 @@ Partial Public Class Form1
 
         If Listselfilter.Items(intf).ToString.Contains("ซ้อน:") Then
 
-            mufil = Split(Listselfilter.Items(intf).ToString, "|")
+            fields = Split(Listselfilter.Items(intf).ToString, "|")
             filteroverlab.Show()
-            filteroverlab.txbovlabfile.Text = mufil(1).Replace("ซ้อน:", "")
+            filteroverlab.txbovlabfile.Text = fields(1).Replace("ซ้อน:", "")
             ' The overlay position is stored as a combo index.
-            filteroverlab.cmboverlabvdopos.SelectedIndex = CInt(mufil(2))
-            filteroverlab.txblabpadding.Text = mufil(3)
+            filteroverlab.cmboverlabvdopos.SelectedIndex = CInt(fields(2))
+            filteroverlab.txblabpadding.Text = fields(3)
 
         End If
 
@@ -348,20 +348,20 @@ Partial Public Class Form1
         End If
 
         If Listselfilter.Items(intf).ToString.Contains("box:") Then
-            mufil = Split(Listselfilter.Items(intf).ToString, ":")
+            fields = Split(Listselfilter.Items(intf).ToString, ":")
             filterbox.Text = "filterbox" & "-" & intf
             filterbox.Show()
-            filterbox.TxtBox_pos_x.Text = mufil(1)
-            filterbox.TxtBox_pos_y.Text = mufil(2)
-            filterbox.TxtBox_width.Text = mufil(3)
-            filterbox.TxtBox_hight.Text = mufil(4)
-            filterbox.TextBox_tick_border.Text = mufil(5)
-            filterbox.txtbbxcolor.SelectedIndex = (filterbox.txtbbxcolor.FindString(mufil(6)))
-            filterbox.ComboBox1.SelectedIndex = (filterbox.ComboBox1.FindString(mufil(7)))
+            filterbox.TxtBox_pos_x.Text = fields(1)
+            filterbox.TxtBox_pos_y.Text = fields(2)
+            filterbox.TxtBox_width.Text = fields(3)
+            filterbox.TxtBox_hight.Text = fields(4)
+            filterbox.TextBox_tick_border.Text = fields(5)
+            filterbox.txtbbxcolor.SelectedIndex = (filterbox.txtbbxcolor.FindString(fields(6)))
+            filterbox.ComboBox1.SelectedIndex = (filterbox.ComboBox1.FindString(fields(7)))
             ' Field 8 holds "True" or "False".
-            filterbox.CheckBox1.Checked = CBool(mufil(8))
-            filterbox.txtbxsrt.Text = mufil(9)
-            filterbox.txtbxend.Text = mufil(10)
+            filterbox.CheckBox1.Checked = CBool(fields(8))
+            filterbox.txtbxsrt.Text = fields(9)
+            filterbox.txtbxend.Text = fields(10)
         End If
 
     End Sub

@@ -8,8 +8,8 @@ Partial Public Class Form1
 
 
     Public Function readcon()
-        Dim linesin As Array
-        Dim configfile As String = ""
+        Dim configlines As String()
+        Dim savedtype As String = ""
 
         If My.Computer.FileSystem.FileExists("ffmpeg.exe") = True Then
             labFmpgDir.Text = My.Computer.FileSystem.CurrentDirectory & "\" & "ffmpeg.exe"
@@ -28,64 +28,64 @@ Partial Public Class Form1
 
         If My.Computer.FileSystem.FileExists("config.ini") = True Then
             ' Read in the system ANSI code page, not UTF-8.
-            linesin = System.IO.File.ReadAllLines("config.ini", System.Text.Encoding.Default)
+            configlines = System.IO.File.ReadAllLines("config.ini", System.Text.Encoding.Default)
 
             ' The format line is optional. Both paths are read only when at least two lines exist.
-            If (linesin.Length > 2) Then
-                configfile = Replace(linesin(2).ToString, "file=", "")
+            If (configlines.Length > 2) Then
+                savedtype = Replace(configlines(2), "file=", "")
             End If
 
-            If (linesin.Length > 1) Then
-                If Path.GetFileName(linesin(0).ToString) = "ffmpeg.exe" And My.Computer.FileSystem.FileExists(linesin(0).ToString) Then
+            If (configlines.Length > 1) Then
+                If Path.GetFileName(configlines(0)) = "ffmpeg.exe" And My.Computer.FileSystem.FileExists(configlines(0)) Then
                     ffmpegexis = "exist"
-                    labFmpgDir.Text = linesin(0).ToString
+                    labFmpgDir.Text = configlines(0)
                     labFfmLocat.Visible = False
                 Else
                     labFfmLocat.Visible = True
                 End If
 
-                If Path.GetFileName(linesin(1).ToString) = "ffplay.exe" And My.Computer.FileSystem.FileExists(linesin(1).ToString) Then
-                    labFFplayLoc.Text = linesin(1).ToString
+                If Path.GetFileName(configlines(1)) = "ffplay.exe" And My.Computer.FileSystem.FileExists(configlines(1)) Then
+                    labFFplayLoc.Text = configlines(1)
                     ffmplayexis = "exist"
                 End If
             End If
 
             ' Format names map to fixed lsbVdoType positions 0 to 16. An unknown or missing name
             ' leaves the selection unchanged.
-            If (configfile = "mp4") Then
+            If (savedtype = "mp4") Then
                 lsbVdoType.SelectedIndex = 0
-            ElseIf (configfile = "mkv") Then
+            ElseIf (savedtype = "mkv") Then
                 lsbVdoType.SelectedIndex = 1
-            ElseIf (configfile = "avi") Then
+            ElseIf (savedtype = "avi") Then
                 lsbVdoType.SelectedIndex = 2
-            ElseIf (configfile = "mov") Then
+            ElseIf (savedtype = "mov") Then
                 lsbVdoType.SelectedIndex = 3
-            ElseIf (configfile = "wmv") Then
+            ElseIf (savedtype = "wmv") Then
                 lsbVdoType.SelectedIndex = 4
-            ElseIf (configfile = "webm") Then
+            ElseIf (savedtype = "webm") Then
                 lsbVdoType.SelectedIndex = 5
 
-            ElseIf (configfile = "mp3") Then
+            ElseIf (savedtype = "mp3") Then
                 lsbVdoType.SelectedIndex = 6
-            ElseIf (configfile = "m4a") Then
+            ElseIf (savedtype = "m4a") Then
                 lsbVdoType.SelectedIndex = 7
-            ElseIf (configfile = "ac3") Then
+            ElseIf (savedtype = "ac3") Then
                 lsbVdoType.SelectedIndex = 8
-            ElseIf (configfile = "aac") Then
+            ElseIf (savedtype = "aac") Then
                 lsbVdoType.SelectedIndex = 9
-            ElseIf (configfile = "ogg") Then
+            ElseIf (savedtype = "ogg") Then
                 lsbVdoType.SelectedIndex = 10
-            ElseIf (configfile = "wav") Then
+            ElseIf (savedtype = "wav") Then
                 lsbVdoType.SelectedIndex = 11
-            ElseIf (configfile = "dat") Then
+            ElseIf (savedtype = "dat") Then
                 lsbVdoType.SelectedIndex = 12
-            ElseIf (configfile = "mpg") Then
+            ElseIf (savedtype = "mpg") Then
                 lsbVdoType.SelectedIndex = 13
-            ElseIf (configfile = "3gp") Then
+            ElseIf (savedtype = "3gp") Then
                 lsbVdoType.SelectedIndex = 14
-            ElseIf (configfile = "flv") Then
+            ElseIf (savedtype = "flv") Then
                 lsbVdoType.SelectedIndex = 15
-            ElseIf (configfile = "flac") Then
+            ElseIf (savedtype = "flac") Then
                 lsbVdoType.SelectedIndex = 16
             End If
 
@@ -189,8 +189,8 @@ Partial Public Class Form1
 
     Private Function togif() As String
         Dim togifstr As String = ""
-        Dim togifvalue As String = ""
-        Dim togifselsq As Integer = 0
+        Dim giflimit As String = ""
+        Dim gifstart As Integer = 0
         Dim gifsplit As String()
 
         ' Fields by position: 1 is the duration in seconds, 2 the output width, 3 to 5 the start
@@ -200,26 +200,26 @@ Partial Public Class Form1
 
         ' Worked example: a value of 150 gives " -fs 50000".
         If Val(gifsplit(6)) > 9 Then
-            togifvalue = " -fs " & ((Val(gifsplit(6)) - 100) * 1000).ToString
+            giflimit = " -fs " & ((Val(gifsplit(6)) - 100) * 1000).ToString
         End If
 
         ' Each of hours, minutes and seconds must be below 61. For example, 0, 1 and 30 give a
         ' start of 90 seconds. Out-of-range input falls back to the start of the file.
         If Val(gifsplit(3)) < 61 And Val(gifsplit(4)) < 61 And Val(gifsplit(5)) < 61 Then
-            togifselsq = (Val(gifsplit(3)) * 60 * 60) + (Val(gifsplit(4)) * 60) + Val(gifsplit(5))
+            gifstart = (Val(gifsplit(3)) * 60 * 60) + (Val(gifsplit(4)) * 60) + Val(gifsplit(5))
 
         Else
             MsgBox("ใส่เวลาไม่ถูกต้อง")
-            togifselsq = 0
+            gifstart = 0
         End If
         ' Called before totalsec is read below.
         totalseconds()
 
         ' If the start plus the duration runs past the source length, the start also falls back to
         ' 0, but the duration is kept.
-        If (togifselsq + gifsplit(1)) > totalsec Then
+        If (gifstart + gifsplit(1)) > totalsec Then
             MsgBox("เวลาที่ใส่ยาวเกินเวลาของวิดีโอต้นฉบับ")
-            togifselsq = 0
+            gifstart = 0
         End If
 
         ' A flag starting with "0" yields two complete command lines joined by a newline: the
@@ -229,9 +229,9 @@ Partial Public Class Form1
         If gifdialog_value.StartsWith("0") Then
             ' -y lets both passes overwrite palette.png in the working directory. A scale of
             ' width:-1 keeps the aspect ratio.
-            togifstr = """" & labFmpgDir.Text & """ -y" & " -ss " & togifselsq & " -t " & gifsplit(1) & " -i " & """" & txtbxFilename.Text & """" & " -vf fps=10,scale=" & gifsplit(2) & ":-1:flags=lanczos,palettegen palette.png" & vbNewLine & """" & labFmpgDir.Text & """ -y" & " -ss " & togifselsq & " -t " & gifsplit(1) & " -i " & """" & txtbxFilename.Text & """" & " -i palette.png -filter_complex " & """" & "fps=10,scale=" & gifsplit(2) & ":-1:flags=lanczos[x];[x][1:v]paletteuse" & """" & togifvalue
+            togifstr = """" & labFmpgDir.Text & """ -y" & " -ss " & gifstart & " -t " & gifsplit(1) & " -i " & """" & txtbxFilename.Text & """" & " -vf fps=10,scale=" & gifsplit(2) & ":-1:flags=lanczos,palettegen palette.png" & vbNewLine & """" & labFmpgDir.Text & """ -y" & " -ss " & gifstart & " -t " & gifsplit(1) & " -i " & """" & txtbxFilename.Text & """" & " -i palette.png -filter_complex " & """" & "fps=10,scale=" & gifsplit(2) & ":-1:flags=lanczos[x];[x][1:v]paletteuse" & """" & giflimit
         Else
-            togifstr = " -ss " & togifselsq & " -t " & gifsplit(1) & " -vf " & "scale=" & gifsplit(2) & ":-1 -gifflags -transdiff "
+            togifstr = " -ss " & gifstart & " -t " & gifsplit(1) & " -vf " & "scale=" & gifsplit(2) & ":-1 -gifflags -transdiff "
         End If
 
         Return togifstr
@@ -518,33 +518,33 @@ Partial Public Class Form1
     End Sub
 
     Private Sub lsbVdoSize_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lsbVdoSize.SelectedIndexChanged
-        Dim xs
+        Dim answer
         ' Indices 6, 8 and 9 ask for a custom size, width or height and store the answer in
         ' specvdoz.
         If lsbVdoSize.SelectedIndex() = 6 Then
-            xs = InputBox("พิมพ์ขนาดวิดีโอที่ต้องการ เช่น 320x240", "กำหนดขนาดวิดีโอ", "320x240")
-            If xs Is "" Then
+            answer = InputBox("พิมพ์ขนาดวิดีโอที่ต้องการ เช่น 320x240", "กำหนดขนาดวิดีโอ", "320x240")
+            If answer Is "" Then
                 lsbVdoSize.SelectedIndex = 0
             Else
-                specvdoz = xs
+                specvdoz = answer
             End If
         End If
 
         If lsbVdoSize.SelectedIndex() = 8 Then
-            xs = InputBox("ใส่ความกว้างของวิดีโอ", "กำหนดขนาดวิดีโอตามความกว้าง", "720")
-            If xs Is "" Then
+            answer = InputBox("ใส่ความกว้างของวิดีโอ", "กำหนดขนาดวิดีโอตามความกว้าง", "720")
+            If answer Is "" Then
                 lsbVdoSize.SelectedIndex = 0
             Else
-                specvdoz = xs
+                specvdoz = answer
             End If
         End If
 
         If lsbVdoSize.SelectedIndex() = 9 Then
-            xs = InputBox("ใส่ความสูงของวิดีโอ", "กำหนดขนาดวิดีโอตามความสูง", "720")
-            If xs Is "" Then
+            answer = InputBox("ใส่ความสูงของวิดีโอ", "กำหนดขนาดวิดีโอตามความสูง", "720")
+            If answer Is "" Then
                 lsbVdoSize.SelectedIndex = 0
             Else
-                specvdoz = xs
+                specvdoz = answer
             End If
         End If
         ' Any size other than index 0 moves the codec choice off index 0.

@@ -2,24 +2,24 @@ Imports System.Text.RegularExpressions
 Public Class filterbox
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Dim counter As String
-        Dim nameedit As String = Me.Text.Replace("filterbox-", "")
+        Dim record As String
+        Dim editindex As String = Me.Text.Replace("filterbox-", "")
         ' Fields are joined with ":" in a fixed order: x, y, width, height, border, colour,
         ' opacity, fill flag, start, end. With the defaults this gives
         ' "300:200:200:200:10:White:1:False:0:0". The text boxes keep only digits and no combo
         ' item has a ":", so no field adds an extra separator.
-        counter = TxtBox_pos_x.Text + ":" + TxtBox_pos_y.Text + ":" + TxtBox_width.Text + ":" + TxtBox_hight.Text + ":" + TextBox_tick_border.Text + ":" + txtbbxcolor.SelectedItem.ToString + ":" + ComboBox1.SelectedItem.ToString + ":" + CStr(CheckBox1.Checked) + ":" + txtbxsrt.Text + ":" + txtbxend.Text
+        record = TxtBox_pos_x.Text + ":" + TxtBox_pos_y.Text + ":" + TxtBox_width.Text + ":" + TxtBox_hight.Text + ":" + TextBox_tick_border.Text + ":" + txtbbxcolor.SelectedItem.ToString + ":" + ComboBox1.SelectedItem.ToString + ":" + CStr(CheckBox1.Checked) + ":" + txtbxsrt.Text + ":" + txtbxend.Text
         ' A caption containing "-" marks edit mode. The number after "filterbox-" is the list
         ' index of the entry being replaced.
         If Not (Not Me.Text.Contains("-")) Then
             ' Inserting first pushes the old entry to index + 1, and the next line removes it
             ' there, so the new entry keeps its place.
-            Form1.Listselfilter.Items.Insert((Val(nameedit)), "box:" + counter)
-            Form1.Listselfilter.Items.RemoveAt((Val(nameedit) + 1))
+            Form1.Listselfilter.Items.Insert((Val(editindex)), "box:" + record)
+            Form1.Listselfilter.Items.RemoveAt((Val(editindex) + 1))
             Me.Close()
         Else
 
-            Form1.Listselfilter.Items.Add("box:" + counter)
+            Form1.Listselfilter.Items.Add("box:" + record)
             Me.Close()
         End If
     End Sub
