@@ -14,7 +14,7 @@ Partial Public Class Form1
         ' config.ini still wins.
         lsbVdoType.SelectedIndex = 0
         readcon()
-        If lsbVdoType.SelectedIndex = (6) Then
+        If lsbVdoType.SelectedIndex = 6 Then
             lstSound.SelectedIndex = 1
             ckbSndonly.Checked = True
         ElseIf lsbVdoType.SelectedIndex = 7 Then

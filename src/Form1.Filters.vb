@@ -82,7 +82,7 @@ Partial Public Class Form1
         Dim filt() As String = Split(lstfilt, ":")
 
         ' Total frames, truncated: 25 fps times 10.5 s gives 262.
-        Dim frms As Integer = CInt(Int(Val(labipfps.Text) * totalsec))
+        Dim frms As Integer = Int(Val(labipfps.Text) * totalsec)
 
 
         ' The color option is added only when a color was chosen.
@@ -98,8 +98,7 @@ Partial Public Class Form1
 
         If Val(filt(2)) > 0 Then
 
-            fad2 = "fade=out:" & Val(filt(1)) * Val(labipfps.Text)
-            Dim outframes As Integer = CInt(Val(filt(2)) * Val(Val(labipfps.Text)))
+            Dim outframes As Integer = CInt(Val(filt(2)) * Val(labipfps.Text))
             ' The fade-out ends on the last frame. With 250 frames and 2 s at 25 fps it gives
             ' "fade=out:200:50".
             fad2 = "fade=out:" & frms - outframes & ":" & outframes.ToString & ":" & fadcolor
@@ -320,7 +319,7 @@ Partial Public Class Form1
             filterfade.Show()
             filterfade.TextBox1.Text = fields(1)
             filterfade.TextBox2.Text = fields(2)
-            filterfade.cmbfadecolor.SelectedIndex = (filterfade.cmbfadecolor.FindString(fields(3)))
+            filterfade.cmbfadecolor.SelectedIndex = filterfade.cmbfadecolor.FindString(fields(3))
             filterfade.Text = "filterfade" & "-" & intf
 
 
@@ -356,8 +355,8 @@ Partial Public Class Form1
             filterbox.TxtBox_width.Text = fields(3)
             filterbox.TxtBox_hight.Text = fields(4)
             filterbox.TextBox_tick_border.Text = fields(5)
-            filterbox.txtbbxcolor.SelectedIndex = (filterbox.txtbbxcolor.FindString(fields(6)))
-            filterbox.ComboBox1.SelectedIndex = (filterbox.ComboBox1.FindString(fields(7)))
+            filterbox.txtbbxcolor.SelectedIndex = filterbox.txtbbxcolor.FindString(fields(6))
+            filterbox.ComboBox1.SelectedIndex = filterbox.ComboBox1.FindString(fields(7))
             ' Field 8 holds "True" or "False".
             filterbox.CheckBox1.Checked = CBool(fields(8))
             filterbox.txtbxsrt.Text = fields(9)

@@ -7,7 +7,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Public Function readcon()
+    Public Sub readcon()
         Dim configlines As String()
         Dim savedtype As String = ""
 
@@ -90,7 +90,7 @@ Partial Public Class Form1
             End If
 
         End If
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Runs ffmpeg on the loaded file and fills the input labels and track lists from what it
@@ -379,14 +379,14 @@ Partial Public Class Form1
     ''' never inherits a value from an earlier one. Each tool handler calls this before setting its
     ''' own value.
     ''' </summary>
-    Private Function clstoolval()
+    Private Sub clstoolval()
         secsplit = ""
         seccut = ""
         labcroptime.Text = "croptime"
         vdorotate = ""
         txtboxFileLogo.Clear()
 
-    End Function
+    End Sub
 
     Private Sub ckbAddaudiotck_CheckedChanged(sender As Object, e As EventArgs) Handles ckbAddaudiotck.CheckedChanged
         If ckbAddaudiotck.Checked Then
@@ -419,7 +419,6 @@ Partial Public Class Form1
 
         labvdowh.Text = "labvdowh"
         labInputlengh.Text = "ความยาว:"
-        labInputsndtrck.Text = "แทร็คเสียง"
         labInputsndtrck.Text = "แทร็คเสียง"
         labInputsubtitle.Text = "ซับไตเติ้ล"
         labipfps.Text = "fps"
@@ -507,7 +506,7 @@ Partial Public Class Form1
 
     Private Sub cmblogosec_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmblogosec.SelectedIndexChanged
 
-        Select Case cmblogosec.SelectedIndex()
+        Select Case cmblogosec.SelectedIndex
             Case 1
                 txblogosec.Visible = True
                 txblogotxt.Visible = True
@@ -521,7 +520,7 @@ Partial Public Class Form1
         Dim answer
         ' Indices 6, 8 and 9 ask for a custom size, width or height and store the answer in
         ' specvdoz.
-        If lsbVdoSize.SelectedIndex() = 6 Then
+        If lsbVdoSize.SelectedIndex = 6 Then
             answer = InputBox("พิมพ์ขนาดวิดีโอที่ต้องการ เช่น 320x240", "กำหนดขนาดวิดีโอ", "320x240")
             If answer Is "" Then
                 lsbVdoSize.SelectedIndex = 0
@@ -530,7 +529,7 @@ Partial Public Class Form1
             End If
         End If
 
-        If lsbVdoSize.SelectedIndex() = 8 Then
+        If lsbVdoSize.SelectedIndex = 8 Then
             answer = InputBox("ใส่ความกว้างของวิดีโอ", "กำหนดขนาดวิดีโอตามความกว้าง", "720")
             If answer Is "" Then
                 lsbVdoSize.SelectedIndex = 0
@@ -539,7 +538,7 @@ Partial Public Class Form1
             End If
         End If
 
-        If lsbVdoSize.SelectedIndex() = 9 Then
+        If lsbVdoSize.SelectedIndex = 9 Then
             answer = InputBox("ใส่ความสูงของวิดีโอ", "กำหนดขนาดวิดีโอตามความสูง", "720")
             If answer Is "" Then
                 lsbVdoSize.SelectedIndex = 0
@@ -601,9 +600,8 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Function filteradded() As String
-        ' Rebuilt from scratch on every call. The result is left in shfilsel, and no value is
-        ' returned.
+    Private Sub filteradded()
+        ' Rebuilt from scratch on every call. The result is left in shfilsel.
         shfilsel = "" 'clear value
         ' Overlay items assign to shfilsel rather than append, so a chosen overlay discards any
         ' rotate, flip or colour pieces collected before it in the list.
@@ -698,7 +696,7 @@ Partial Public Class Form1
             Next
         End If
 
-    End Function
+    End Sub
 
     Private Sub labrmsnd_Click(sender As Object, e As EventArgs) Handles labrmsnd.Click
         txtboxfileSound1.Clear()

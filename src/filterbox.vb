@@ -11,11 +11,11 @@ Public Class filterbox
         record = TxtBox_pos_x.Text + ":" + TxtBox_pos_y.Text + ":" + TxtBox_width.Text + ":" + TxtBox_hight.Text + ":" + TextBox_tick_border.Text + ":" + txtbbxcolor.SelectedItem.ToString + ":" + ComboBox1.SelectedItem.ToString + ":" + CStr(CheckBox1.Checked) + ":" + txtbxsrt.Text + ":" + txtbxend.Text
         ' A caption containing "-" marks edit mode. The number after "filterbox-" is the list
         ' index of the entry being replaced.
-        If Not (Not Me.Text.Contains("-")) Then
+        If Me.Text.Contains("-") Then
             ' Inserting first pushes the old entry to index + 1, and the next line removes it
             ' there, so the new entry keeps its place.
-            Form1.Listselfilter.Items.Insert((Val(editindex)), "box:" + record)
-            Form1.Listselfilter.Items.RemoveAt((Val(editindex) + 1))
+            Form1.Listselfilter.Items.Insert(Val(editindex), "box:" + record)
+            Form1.Listselfilter.Items.RemoveAt(Val(editindex) + 1)
             Me.Close()
         Else
 

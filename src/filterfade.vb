@@ -1,7 +1,6 @@
 Public Class filterfade
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Dim strcolor As String = cmbfadecolor.SelectedItem.ToString
         Dim strreplace As String = ""
         ' A title of the form "filterfade-N" puts the dialog in edit mode, which replaces list
         ' entry N instead of adding one.

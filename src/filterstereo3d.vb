@@ -20,7 +20,7 @@ Public Class filterstereo3d
                 Form1.Listselfilter.Items.Add("stereo3d:" & in3d & "|" & out3d & "|" & lst3din.SelectedIndex & "|" & lst3dout.SelectedIndex)
                 Form1.labfilterused.Text = Form1.labfilterused.Text + "stereo3d:"
             Else
-                a = Split(Label3.Text.ToString, "|")
+                a = Split(Label3.Text, "|")
 
 
                 'ลบของเก่าออก
@@ -48,7 +48,7 @@ Public Class filterstereo3d
             lst3dout.SelectedIndex = 0
         Else
 
-            a = Split(Label3.Text.ToString, "|")
+            a = Split(Label3.Text, "|")
             lst3din.SelectedIndex = a(2)
             lst3dout.SelectedIndex = a(3)
         End If

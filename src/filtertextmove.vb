@@ -7,7 +7,6 @@ Public Class filtertextmove
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         DialogResult = Windows.Forms.DialogResult.OK
 
-        Dim temp As String
         Dim ptype As String = lstbxtmv.SelectedItem.ToString
 
         ' A "|" in the typed text or font would shift every later field of the record, so it is
@@ -23,8 +22,7 @@ Public Class filtertextmove
                 Form1.Listselfilter.Items.Add(ptype & "|" & txtbmove.Text & "|" & txtbxftfont.Text & "|" & txtbxfntsize.Text & "|" & txtbxtxsec.Text & "|" & txtbtxcolor.SelectedItem.ToString & "|" & txtbxtxspeed.Text & "|" & cmbtextpos.SelectedItem.ToString & "|" & txtbtxcolor.SelectedIndex & "|" & txtstop.Text & "|" & value_pos_x.Text & "|" & value_pos_y.Text & "|" & shdw_bder_box.SelectedItem.ToString & "|" & color_listbx.SelectedItem.ToString & "|" & shdw_bder_box.SelectedIndex & "|" & color_listbx.SelectedIndex & "|" & txtborder_thick.Text)
 
             Else
-                temp = value_keeper.Text.ToString
-                Dim temp_split = Split(temp, "|")
+                Dim temp_split = Split(value_keeper.Text, "|")
 
                 ' Field 17 of value_keeper is the list position of the entry being edited. It
                 ' follows the 17 stored fields (0 to 16), and VB converts it from text to a number
@@ -63,8 +61,7 @@ Public Class filtertextmove
         Else
             add_to_new_text.Visible = True
 
-            Dim temp = value_keeper.Text.ToString
-            Dim temp_split = Split(temp, "|")
+            Dim temp_split = Split(value_keeper.Text, "|")
 
             ' The movement is restored first because its change handler refills cmbtextpos and
             ' resets it to 0, which would overwrite a position set earlier.
@@ -147,7 +144,7 @@ Public Class filtertextmove
             Dim files() As String
             files = e.Data.GetData(DataFormats.FileDrop)
             ' Only the first dropped file is kept.
-            txtbxftfont.Text = (files(0))
+            txtbxftfont.Text = files(0)
         End If
     End Sub
 
