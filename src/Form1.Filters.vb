@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'removeege
+    'remove subtitle
     Private Sub labrmsub_Click(sender As Object, e As EventArgs) Handles labrmsub.Click
         txtboxSubtitle.Clear()
         labrmsub.Visible = False

@@ -55,7 +55,7 @@ Public Class filterbox
         Dim r As New Regex("[^\d]")
         TxtBox_width.Text = r.Replace(TxtBox_width.Text, "")
     End Sub
-    Private Sub TxtBox_width_border_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBox_width.KeyPress
+    Private Sub TxtBox_width_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBox_width.KeyPress
         If Not Char.IsNumber(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
