@@ -288,14 +288,13 @@ Partial Public Class Form1
         End If
     End Function
     Public Function addlogo(ByVal filelogo As String) As String
-        Dim tmplogopos As String = ""
         Dim tmplogopading As String = txblogopadding.Text
-        Dim tmplogoson As Integer
+        Dim tmplogopos As Integer
         Dim tmplogosec As String = ""
         ' The value passed in is discarded. The logo path always comes from txtboxFileLogo.
         filelogo = ""
         Dim tmplogolast As String = ""
-        tmplogoson = cmbLogoPos.SelectedIndex
+        tmplogopos = cmbLogoPos.SelectedIndex
         ' Val reads the leading number, so empty or non-numeric text gives a padding of 0. Values
         ' of 1 or more are passed on exactly as typed.
         If Val(txblogopadding.Text) < 1 Then
@@ -311,7 +310,7 @@ Partial Public Class Form1
         End If
 
         If Not String.IsNullOrEmpty(txtboxFileLogo.Text) Then
-            Select Case tmplogoson
+            Select Case tmplogopos
                 ' Index 0 is top-right. With padding 10 this gives overlay=main_w-overlay_w-10:10,
                 ' which puts the logo 10 px in from the right and top edges.
                 Case 0 : tmplogolast = "-filter_complex overlay=main_w-overlay_w-" & tmplogopading & ":" & tmplogopading

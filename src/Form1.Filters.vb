@@ -422,9 +422,9 @@ Partial Public Class Form1
 
     Private Sub txtboxfileSound1_TextChanged(sender As Object, e As EventArgs) Handles txtboxfileSound1.TextChanged
         ' Upper-casing lets ".aac" match. The indexes depend on lstSound's item order.
-        Dim filednd As String = Path.GetExtension(txtboxfileSound1.Text.ToUpper)
+        Dim filetype As String = Path.GetExtension(txtboxfileSound1.Text.ToUpper)
 
-        Select Case filednd
+        Select Case filetype
             Case ".AAC"
                 lstSound.SelectedIndex = 4
             Case ".AC3"

@@ -1,16 +1,12 @@
 Public Class Form3
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         ' Opens the page in the default browser through the shell.
-        Dim proving As String = "https://www.facebook.com/examplepage"
-
-        Process.Start(proving)
+        Process.Start("https://www.facebook.com/examplepage")
 
     End Sub
 
     Private Sub Label6_Click(sender As Object, e As EventArgs) Handles Label6.Click
-        Dim proving As String = "https://www.sample-site.example/"
-
-        Process.Start(proving)
+        Process.Start("https://www.sample-site.example/")
 
     End Sub
     ''' <summary>

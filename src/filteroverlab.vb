@@ -70,7 +70,6 @@ Public Class filteroverlab
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Dim itemfilter As String = cmboverlabvdopos.SelectedItem.ToString
-        Dim overlabpad As String = ""
         ' Index 4 is the centre position, where padding is not applied.
         If cmboverlabvdopos.SelectedIndex <> 4 Then
             Form1.labovlabpadding.Text = txblabpadding.Text
