@@ -160,7 +160,6 @@ Partial Public Class Form1
         ffmpg.StartInfo.UseShellExecute = False
         ffmpg.StartInfo.CreateNoWindow = True
         ffmpg.StartInfo.RedirectStandardError = True
-        totalseconds()
         ffmpg.Start()
         Bgw1.ReportProgress(0)
         progline = ffmpg.StandardError.ReadLine()
